@@ -1,0 +1,70 @@
+Option Strict Off
+Option Explicit On
+Friend Class GJB_TAG_Lock
+    Inherits System.Windows.Forms.Form
+    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+        Dim result1 As Integer
+        Dim C As Byte
+        Dim i As Integer
+        Dim data_in(6) As Byte
+        Dim data1, data2 As Byte
+
+        Dim my_data As String
+        ' Padding keeps Mid returning two characters for short text; only the first two are read
+        ' as hex, e.g. "3A..." gives i = 58.
+        my_data = RFID08.pc_id.Text & "    "
+        i = Val("&H" & Mid(my_data, 1, 2))
+        For C = 0 To 4
+            data_in(C) = &H0s
+        Next 
+
+        ' Area code in byte 0 (TID 0 to user 3); with none checked it falls back to user, as Load
+        ' sets.
+        If (M_Tid.Checked = True) Then
+            data1 = 0
+        ElseIf (M_Code.Checked = True) Then
+            data1 = 1
+        ElseIf (M_Safe.Checked = True) Then
+            data1 = 2
+        ElseIf (M_User.Checked = True) Then
+            data1 = 3
+        Else
+            data1 = 3
+        End If
+        data_in(0) = data1
+
+        ' Permission code in byte 1, 0 to 3; with none checked it falls back to 0, as Load sets.
+        If (Action_0.Checked = True) Then
+            data2 = 0
+        ElseIf (Action_1.Checked = True) Then
+            data2 = 1
+        ElseIf (Action_2.Checked = True) Then
+            data2 = 2
+        ElseIf (Action_3.Checked = True) Then
+            data2 = 3
+        Else
+            data2 = 0
+        End If
+        data_in(1) = data2
+
+        result1 = GJB_Lock_TAG(i, data_in(0))
+        If result1 = &H0s Then
+            result.Text = " 锁定标签成功！ "
+        ElseIf result1 = &H1s Then
+            result.Text = " 锁定标签失败！"
+        Else
+            result.Text = " 锁定标签失败！ 错误代码=" & Hex(data_in(0))
+        End If
+
+    End Sub
+    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
+        Close()
+    End Sub
+    Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
+        result.Text = " "
+    End Sub
+    Private Sub GJB_TAG_Lock_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        M_User.Checked = True
+        Action_0.Checked = True
+    End Sub
+End Class
