@@ -71,3 +71,24 @@ Module Ui
         Return Not e.Handled
     End Function
 End Module
+
+Module Loops
+    ''' <summary>
+    ''' Starts a loop window's loop with its toggle button and stops it from a timer with a second
+    ''' click, as a user would. Returns the toggle's caption and whether 退出 was enabled while the
+    ''' loop ran.
+    ''' </summary>
+    Function RunLoop(ByVal toggle As Button, ByVal quit As Button) As String
+        Dim seen As String = Nothing
+        Using timer As New Timer With {.Interval = 300}
+            AddHandler timer.Tick, Sub()
+                                       timer.Stop()
+                                       seen = toggle.Text & "|" & quit.Enabled
+                                       toggle.PerformClick()
+                                   End Sub
+            timer.Start()
+            toggle.PerformClick()
+        End Using
+        Return seen
+    End Function
+End Module
