@@ -69,7 +69,7 @@ static void restore(void)
             struct tag *t = &fam[f].t[k];
             a = f == EPC ? 2 : 0; /* the TID */
             for (i = 0; i < 12; i++)
-                t->mem[a][i] = (u8)(0xE0 + f * 0x10 + (i ? i * 0x11 + k : 0));
+                t->mem[a][i] = (u8)(i ? f * 0x40 + i * 0x11 + k : 0xE0);
             for (i = 0; i < 12; i++) /* the code, or the EPC from word 2 */
                 t->mem[1][f == EPC ? 4 + i : i] = (u8)((f + 1) * 0x30 + k * 0x0B + i);
             for (i = 0; i < 6; i++)
