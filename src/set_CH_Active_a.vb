@@ -9,7 +9,7 @@ Friend Class set_CH_Active_a
         National.Text = "0-国标920MHz"
         CH_Data.Text = "FFFFFFFFFFFFFFFF"
     End Sub
-    Private Sub CH_Data_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub CH_Data_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles CH_Data.KeyPress
         Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
         Select Case KeyAscii
             ' Only hex digits and Backspace (8) get through; any other key is swallowed.

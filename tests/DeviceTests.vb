@@ -160,6 +160,8 @@ Public Class DeviceTests
                 window.National.Text = "0-国标920MHz"
                 window.Read_a.PerformClick()
                 Assert.Equal("FFFFFFFFFFFFFFFF", window.CH_Data.Text)
+                Assert.True(Accepts(window.CH_Data, "e"c))
+                Assert.False(Accepts(window.CH_Data, "g"c))
                 main.Unlinka.PerformClick()
                 window.Read_a.PerformClick()
                 Assert.Equal(" 读参数数据失败！", window.Result.Text)
