@@ -30,14 +30,13 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub Unlink_succeeds_once_after_a_link()
+    Public Sub Lamp_and_unlink_fail_before_a_link()
         Run(Sub()
                 Dim main = Opened()
-                main.Unlinka.PerformClick()
-                Assert.Equal(" | 断开联接失败！", Items(main.List1))
-                main.lampa.Enabled = True
                 main.lampa.PerformClick()
                 Assert.Contains("驱动LED和蜂鸣器失败", Items(main.List1))
+                main.Unlinka.PerformClick()
+                Assert.Equal(" | 断开联接失败！", Items(main.List1))
                 main.linka.PerformClick()
                 main.Unlinka.PerformClick()
                 Assert.Equal(" | 断开联接成功！", Items(main.List1))
