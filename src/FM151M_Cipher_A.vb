@@ -266,6 +266,7 @@ Friend Class FM151M_Cipher_A
         kkk = n Mod 240
         k = (n - kkk) / 240
         leng = 1
+        Result_Data.Text = ""
         For i = 1 To k
             tagcmd(4) = 240
             For j = 0 To 239
@@ -287,7 +288,7 @@ Friend Class FM151M_Cipher_A
                 temp_str = Mid("00" & Hex(tagback(j)), Len("00" & Hex(tagback(j))) - 1, 2)
                 temp_str1 = temp_str1 & temp_str
             Next j
-            Result_Data.Text = temp_str1
+            Result_Data.Text = Result_Data.Text & temp_str1
         Next i
 
         ' The tail is smaller than 240 bytes and, after the data length check, is still a whole
@@ -310,7 +311,7 @@ Friend Class FM151M_Cipher_A
                 temp_str = Mid("00" & Hex(tagback(j)), Len("00" & Hex(tagback(j))) - 1, 2)
                 temp_str1 = temp_str1 & temp_str
             Next j
-            Result_Data.Text = temp_str1
+            Result_Data.Text = Result_Data.Text & temp_str1
         End If
         ' The release step carries a zero-length payload.
         tagcmd(0) = 2      '释放模块

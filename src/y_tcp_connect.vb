@@ -29,6 +29,10 @@ Friend Class y_tcp_connect
 		k = TCP_LinkCom(handle_string, Val(port_address.Text), ip_bits(0))
 		If k = 0 Then
 			result.Text = " 设备联接成功！"
+			' The main window enables the same reader commands as after a link through 联接.
+			For Each command As Button In New Button() {RFID08.lampa, RFID08.TCP_Link, RFID08.Reseta, RFID08.Unlinka, RFID08.Set_para, RFID08.Set_Device, RFID08.Set_Tag_A, RFID08.Set_GB, RFID08.Set_GJB, RFID08.PSAM_Command, RFID08.GB_Cycle_Read, RFID08.GJB_Cycle_Read, RFID08.EPC_Cycle_Read, RFID08.Command1, RFID08.Command2}
+				command.Enabled = True
+			Next
 		Else
 			result.Text = " 设备联接不成功！"
 		End If

@@ -7,7 +7,7 @@ Public Class yset_ip_address
         ' stay dots.
         gate_address.Mask = "###.###.###.###"
         mask_address.Mask = "###.###.###.###"
-        phy_address.Mask = "##.##.##.##.##.##"
+        phy_address.Mask = "aa.aa.aa.aa.aa.aa"
         ip_address.Mask = "###.###.###.###"
         port_address.Mask = "####"
     End Sub

@@ -88,16 +88,17 @@ Public Class DeviceTests
                 Assert.Equal("4001", window.port_address.Text)
                 Assert.Equal("255.000.000.000", window.mask_address.Text)
                 window.gate_address.Text = "127.000.000.254"
-                window.phy_address.Text = "10.20.30.40.50.60"
+                window.phy_address.Text = "0A.1B.2C.3D.4E.5F"
                 window.ip_address.Text = "127.000.000.002"
                 window.port_address.Text = "4002"
                 window.Button2.PerformClick()
                 Assert.Equal(" 设置读写器IP地址参数成功！ ", window.result.Text)
-                window.ip_address.Text = ""
-                window.phy_address.Text = ""
+                window.Close()
+                Device().TCP_Set.PerformClick()
+                window = Forms.yset_ip_address
                 window.Button1.PerformClick()
                 Assert.Equal("127.000.000.002", window.ip_address.Text)
-                Assert.Equal("10.20.30.40.50.60", window.phy_address.Text)
+                Assert.Equal("0A.1B.2C.3D.4E.5F", window.phy_address.Text)
                 Assert.Equal("127.000.000.254", window.gate_address.Text)
                 Assert.Equal("4002", window.port_address.Text)
                 main.pc_id.Text = "05"
@@ -109,7 +110,8 @@ Public Class DeviceTests
     <Fact>
     Public Sub Tcp_link_needs_the_readers_address_and_port()
         Run(Sub()
-                Dim main = Opened()
+                Dim main = Linked()
+                main.Unlinka.PerformClick()
                 main.TCP_Link.PerformClick()
                 Dim window = Forms.y_tcp_connect
                 window.ip_address.Text = "127.000.000.001"
@@ -119,6 +121,7 @@ Public Class DeviceTests
                 window.port_address.Text = "4001"
                 window.Button1.PerformClick()
                 Assert.Equal(" 设备联接成功！", window.result.Text)
+                Assert.True(main.lampa.Enabled)
                 main.lampa.PerformClick()
                 Assert.Contains("驱动LED和蜂鸣器成功", Items(main.List1))
             End Sub)

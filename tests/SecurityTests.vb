@@ -162,7 +162,9 @@ Public Class SecurityTests
                 Forms.FM151M_APP.Cipher_a.PerformClick()
                 Dim window = Forms.FM151M_Cipher_A
                 window.key_word.Text = "0123"
-                window.Input_Data.Text = "00112233445566778899AABBCCDDEEFF"
+                ' 256 bytes go as a 240-byte chunk and a 16-byte tail.
+                Dim data = String.Concat(Enumerable.Range(0, 256).Select(Function(b) b.ToString("X2")))
+                window.Input_Data.Text = data
                 window.Command1.PerformClick()
                 Assert.Equal(" 密钥长度不对，应为8个字节！", window.result_a.Text)
                 Assert.Equal("", window.Result_Data.Text)
@@ -175,7 +177,7 @@ Public Class SecurityTests
                 window.JIEMI.Checked = True
                 window.Input_Data.Text = secret
                 window.Command1.PerformClick()
-                Assert.Equal("00112233445566778899AABBCCDDEEFF", window.Result_Data.Text)
+                Assert.Equal(data, window.Result_Data.Text)
             End Sub)
     End Sub
 End Class
