@@ -9,7 +9,8 @@ Friend Class FM151M_Cipher_A
 
 	''' <summary>
 	''' Makes three FM151M_Cipher calls in a fixed order: set up (step 0), one call per chunk of
-	''' data (step 1), then release (step 2). Any failed call shows a message and returns at once.
+	''' data (step 1), then release (step 2). Any failed call shows a message and returns at once,
+	''' a failed chunk after releasing the module.
 	''' </summary>
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         Dim test_r As Integer
@@ -278,6 +279,9 @@ Friend Class FM151M_Cipher_A
             test_r = FM151M_Cipher(m, tagcmd(0), tagback(0))
             If test_r <> 0 Then
                 result_a.Text = " Cipher加解密失败！"
+                tagcmd(0) = 2      '释放模块
+                tagcmd(4) = 0
+                FM151M_Cipher(m, tagcmd(0), tagback(0))
                 Exit Sub
             End If
             ' The byte count comes from the reply, not from the block size set above.
@@ -303,6 +307,9 @@ Friend Class FM151M_Cipher_A
             test_r = FM151M_Cipher(m, tagcmd(0), tagback(0))
             If test_r <> 0 Then
                 result_a.Text = " Cipher加解密失败！"
+                tagcmd(0) = 2      '释放模块
+                tagcmd(4) = 0
+                FM151M_Cipher(m, tagcmd(0), tagback(0))
                 Exit Sub
             End If
             word_len = tagback(0)

@@ -8,7 +8,7 @@ Partial Friend Class GB_TAG_Read
         Dim i As Byte
         Dim pc As Integer
         Dim data_p(5) As Byte
-        Dim id_buff(200) As Byte
+        Dim id_buff(255) As Byte
         Dim rt1 As String
         Dim rt2 As String
         Dim m_len As Byte

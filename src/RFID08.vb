@@ -639,9 +639,8 @@ Partial Friend Class RFID08
             Dim hh1 As Integer
 
             str1 = ""
-            ' The byte count for this loop is taken from RB(0), the length returned by the wake
-            ' step.
-            LEN2 = RB(0)
+            ' The byte count for this loop is taken from bc2(0), the length returned by the read.
+            LEN2 = bc2(0)
             For j = 1 To LEN2
                 str_add = "00" + Hex(bc2(j))
                 hh1 = Len("00" + Hex(bc2(j)))

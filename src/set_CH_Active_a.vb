@@ -43,7 +43,7 @@ Friend Class set_CH_Active_a
             Do Until t > 7
                 ' Left-pads each byte to two hex digits: Hex(5) is "5", and the last two
                 ' characters of "005" are "05".
-                t1 = Mid("00" & Hex(CH_Active(t)), Len("00" & Hex(CH_Active(t))) - 1, 2)
+                t1 = Mid("00" & Hex(CH_Active(t + 1)), Len("00" & Hex(CH_Active(t + 1))) - 1, 2)
                 S = S & t1
                 t = t + 1
             Loop

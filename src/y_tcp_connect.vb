@@ -9,7 +9,7 @@ Friend Class y_tcp_connect
 
 	Private Sub y_tcp_connect_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		ip_address.Mask = "###.###.###.###"
-		port_address.Mask = "####"
+		port_address.Mask = "#####"
 	End Sub
 
 	Private Sub Button1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button1.Click

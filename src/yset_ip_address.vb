@@ -9,7 +9,7 @@ Public Class yset_ip_address
         mask_address.Mask = "###.###.###.###"
         phy_address.Mask = "aa.aa.aa.aa.aa.aa"
         ip_address.Mask = "###.###.###.###"
-        port_address.Mask = "####"
+        port_address.Mask = "#####"
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -162,7 +162,7 @@ Public Class yset_ip_address
         Dim i, OffPos As Byte
         Dim k2 As Integer
         Dim buf_string() As String
-        Dim s_result() As Byte
+        Dim s_result() As Integer
         ReDim s_result(6)
         Dim p As Integer
 
@@ -229,8 +229,8 @@ Public Class yset_ip_address
         '-----------------------
 
         p = Val(port_address.Text) '通信端口号
-        ' This splits the port into high and low bytes, e.g. 8080 -> 31 and 144. The "####" mask
-        ' caps the port at 9999, so it fits in two bytes.
+        ' This splits the port into high and low bytes, e.g. 8080 -> 31 and 144. The "#####" mask
+        ' takes five digits, so every port up to 65535 fits in two bytes.
         port_bits(0) = Int(p / 256) And &HFF
         port_bits(1) = p And &HFF
         '-----------------------

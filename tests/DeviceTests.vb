@@ -91,6 +91,7 @@ Public Class DeviceTests
                 window.phy_address.Text = "0A.1B.2C.3D.4E.5F"
                 window.ip_address.Text = "127.000.000.002"
                 window.port_address.Text = "4002"
+                window.mask_address.Text = "255.255.255.256"
                 window.Button2.PerformClick()
                 Assert.Equal(" 设置读写器IP地址参数成功！ ", window.result.Text)
                 window.Close()

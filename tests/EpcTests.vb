@@ -41,7 +41,7 @@ Public Class EpcTests
                 window.Query_Start.PerformClick()
                 window.Query_Read.PerformClick()
                 Assert.Equal("0C    AB CD 92 93 94 95 96 97 98 99 9A 9B ", window.Query_list.Items(4))
-                write.Write_Start.Text = "20"
+                write.Write_Start.Text = "7F"
                 write.Command1.PerformClick()
                 Assert.Contains(" 块写标签数据失败！ 错误代码=3", Items(write.Result))
             End Sub)

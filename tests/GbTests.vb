@@ -106,6 +106,9 @@ Public Class GbTests
                 Assert.Equal(" 读标签数据失败！错误代码=4", Read().result.Text)
                 Forms.GB_TAG_Read.M_User2.Checked = True
                 Assert.Equal(" 读标签数据成功！ ", Read().result.Text)
+                Forms.GB_TAG_Read.Read_Len.Text = "70"
+                Assert.Equal(" 读标签数据成功！ ", Read().result.Text)
+                Assert.Equal(224 * 3, Forms.GB_TAG_Read.List1.Items(5).ToString().Length)
                 Forms.RFID08.pc_id.Text = "05"
                 lock.Command1.PerformClick()
                 Assert.Equal(" 锁定标签失败！", lock.result.Text)

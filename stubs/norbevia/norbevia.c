@@ -16,7 +16,7 @@ typedef unsigned char u8;
 
 enum { GB, GJB, EPC };
 #define NTAG 3
-#define AREA 64 /* bytes in each memory area of a tag: 32 words */
+#define AREA 254 /* bytes in each memory area of a tag: 127 words, the most a reply's count byte covers */
 
 struct tag {
     u8 mem[19][AREA];  /* GB: 0 info/TID, 1 code, 2 safe, 3-18 user 1-16; GJB 0-3; EPC banks 0-3 */
@@ -187,7 +187,7 @@ int Get_Work_Param(int id, u8 *p) { return copy(id, p, r.work, 11); }
 int Set_Menjin_Param(int id, u8 *p) { return copy(id, r.menjin, p, 5); }
 int Get_Menjin_Param(int id, u8 *p) { return copy(id, p, r.menjin, 5); }
 int Set_CH_Active(int id, u8 *p) { return p[0] > 4 || copy(id, r.ch[p[0]], p + 1, 8); }
-int Get_CH_Active(int id, u8 *p) { return p[0] > 4 || copy(id, p, r.ch[p[0]], 8); }
+int Get_CH_Active(int id, u8 *p) { return p[0] > 4 || copy(id, p + 1, r.ch[p[0]], 8); }
 
 /* ---------------------------------------------------------------- tags: GB, GJB and EPC */
 
