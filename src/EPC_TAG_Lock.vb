@@ -2,15 +2,15 @@ Friend Class EPC_TAG_Lock
 	Inherits System.Windows.Forms.Form
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-		Dim R_CODE, CNT As Integer
-		Dim cc_id As String
+		Dim R_CODE, dev_no As Integer
+		Dim pc_id_text As String
 		Dim Mem(6) As Byte
 		Dim A_Bit As Byte
 		
-		cc_id = RFID08.pc_id.Text & "    "
-		' The first two characters of the tag-ID text are read as a hex number, so "0C..." gives
-		' CNT = 12; empty text gives 0.
-		CNT = CInt(Val("&H" & Mid(cc_id, 1, 2)))
+		pc_id_text = RFID08.pc_id.Text & "    "
+		' The first two characters of pc_id are read as a hex number, so "0C..." gives
+		' dev_no = 12; empty text gives 0.
+		dev_no = CInt(Val("&H" & Mid(pc_id_text, 1, 2)))
 
 		' Mem(0) to Mem(4) hold the kill, access, EPC, TID and user areas in that order, and
 		' EPC_Lock_TAG is handed Mem(0), so that order must not change.
@@ -120,7 +120,7 @@ Friend Class EPC_TAG_Lock
 		End If
         'USER
 
-		R_CODE = EPC_Lock_TAG(CNT, Mem(0))
+		R_CODE = EPC_Lock_TAG(dev_no, Mem(0))
 		
 		If R_CODE = 0 Then
 			result.Text = " 锁定标签成功！ "

@@ -6,7 +6,7 @@ Friend Class EPC_TAG_Loop_Read
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		Dim retn_int As Integer
 		
-		Dim comports As Integer
+		Dim dev_no As Integer
 		Dim read_data(4) As Byte
 		Dim TAG_ID(48) As Byte
 		Dim alarm_data(48) As Byte
@@ -29,21 +29,21 @@ Friend Class EPC_TAG_Loop_Read
 		TAG_ID(1) = &H0
 		TAG_ID(2) = &H0
 		TAG_ID(3) = &H0
-		comports = 255
+		dev_no = 255
 		Do 
 			If exit_flag = 1 Then Exit Do
-			retn_int = EPC_Wake_TAG(comports, TAG_ID(0), alarm_data(0))
+			retn_int = EPC_Wake_TAG(dev_no, TAG_ID(0), alarm_data(0))
 			' Each step runs only if the previous one returned 0. An unchecked step leaves
 			' retn_int at 0, so later steps still run.
 			If retn_int = 0 Then
-				If access_enable.CheckState = System.Windows.Forms.CheckState.Checked Then retn_int = EPC_Access_Proc(comports)
+				If access_enable.CheckState = System.Windows.Forms.CheckState.Checked Then retn_int = EPC_Access_Proc(dev_no)
 				If retn_int = 0 Then
 					
 					read_data(0) = &H3
 					read_data(1) = &H0
 					read_data(2) = &H0
 					read_data(3) = &H8
-					If read_enable.CheckState = System.Windows.Forms.CheckState.Checked Then retn_int = EPC_Read_TAG(comports, read_data(0), alarm_data(0))
+					If read_enable.CheckState = System.Windows.Forms.CheckState.Checked Then retn_int = EPC_Read_TAG(dev_no, read_data(0), alarm_data(0))
 					If retn_int = 0 Then
 						write_data(0) = &H3
 						write_data(1) = &H0
@@ -51,16 +51,16 @@ Friend Class EPC_TAG_Loop_Read
 						write_data(3) = &H1
 						write_data(4) = &H55
 						write_data(5) = &H55
-						If write_enable.CheckState = System.Windows.Forms.CheckState.Checked Then retn_int = EPC_Write_TAG(comports, write_data(0))
+						If write_enable.CheckState = System.Windows.Forms.CheckState.Checked Then retn_int = EPC_Write_TAG(dev_no, write_data(0))
 						If retn_int = 0 Then
-							retn_int = EPC_Halt_TAG(comports)
-							retn_int = ALARM(comports, 7, 5, 5, 1)
+							retn_int = EPC_Halt_TAG(dev_no)
+							retn_int = ALARM(dev_no, 7, 5, 5, 1)
 						End If
 					End If
 				End If
 			End If
 			' Halts the tag on every pass, whatever the result.
-			retn_int = EPC_Halt_TAG(comports)
+			retn_int = EPC_Halt_TAG(dev_no)
 			' DoEvents lets a second click run Command1_Click nested here; that call sets
 			' exit_flag to 1 and returns, so this loop exits at its next check.
 			System.Windows.Forms.Application.DoEvents()

@@ -8,14 +8,14 @@ Friend Class EPC_TAG_Write_Block
 Dim W_Data() As Byte
 Dim lens As Byte
 Dim stadd As String
-Dim RFID_Len As Integer
+Dim dev_no As Integer
     Dim cret As Integer
 ReDim W_Data(100)
         On Error GoTo Write_error
 
-        ' The spaces keep Mid$ at two characters, so an empty PC gives Val("&H  ") = 0; "3000"
+        ' The spaces keep Mid$ at two characters, so an empty pc_id gives Val("&H  ") = 0; "3000"
         ' gives &H30 = 48.
-        RFID_Len = Val("&H" + Mid$(RFID08.pc_id.Text + "    ", 1, 2))
+        dev_no = Val("&H" + Mid$(RFID08.pc_id.Text + "    ", 1, 2))
 
         ' The bank number is the first character of the combo text, so "3--User" gives 3.
         W_Data(0) = Mid$(Write_Bank.Text, 1, 1)
@@ -39,7 +39,7 @@ ReDim W_Data(100)
             W_Data(lens + 4) = Val("&h" + Mid$(Trim$(Write_Data.Text + "00000000000000000"), lens * 2 + 1, 2))
         Next lens
 
-        cret = EPC_Write_Block_TAG(RFID_Len, W_Data(0))
+        cret = EPC_Write_Block_TAG(dev_no, W_Data(0))
         If cret = 0 Then
             Result.Items.Add(" 块写标签数据成功！ ")
         ElseIf cret = 1 Then

@@ -16,7 +16,7 @@ Friend Class FM151M_Cipher_A
         Dim test_r As Integer
         Dim leng As Object
         Dim kkk As Short
-        Dim m As Integer
+        Dim dev_no As Integer
         ' Every request uses tagcmd as (0) step, (1) direction, (2) mode, (3) cipher code, (4)
         ' payload byte count, (5 on) payload. In a reply, tagback(0) is the result byte count and
         ' the result bytes start at tagback(1).
@@ -33,7 +33,7 @@ Friend Class FM151M_Cipher_A
         ' The first two characters of pc_id are read as a hex number. That value is passed as the
         ' first argument to every FM151M_Cipher call.
         temp_str = RFID08.pc_id.Text & "    "
-        m = Val("&H" & Mid(temp_str, 1, 2))
+        dev_no = Val("&H" & Mid(temp_str, 1, 2))
 
         tagcmd(0) = 0      '初始化模块
         If JIAMI.Checked = True Then
@@ -219,7 +219,7 @@ Friend Class FM151M_Cipher_A
         ' The count covers the key plus the IV. For example, TDES with a 24-byte key in CBC mode
         ' gives 24 + 8 = 32.
         tagcmd(4) = CByte(k - 5)  '密钥长度
-        test_r = FM151M_Cipher(m, tagcmd(0), tagback(0))
+        test_r = FM151M_Cipher(dev_no, tagcmd(0), tagback(0))
         If test_r <> 0 Then
             result_a.Text = " Cipher 初始化失败！"
             Exit Sub
@@ -276,12 +276,12 @@ Friend Class FM151M_Cipher_A
                 leng = leng + 2
             Next j
 
-            test_r = FM151M_Cipher(m, tagcmd(0), tagback(0))
+            test_r = FM151M_Cipher(dev_no, tagcmd(0), tagback(0))
             If test_r <> 0 Then
                 result_a.Text = " Cipher加解密失败！"
                 tagcmd(0) = 2      '释放模块
                 tagcmd(4) = 0
-                FM151M_Cipher(m, tagcmd(0), tagback(0))
+                FM151M_Cipher(dev_no, tagcmd(0), tagback(0))
                 Exit Sub
             End If
             ' The byte count comes from the reply, not from the block size set above.
@@ -304,12 +304,12 @@ Friend Class FM151M_Cipher_A
                 tagcmd(j + 5) = Val("&h" & temp_str)  '输入数据
                 leng = leng + 2
             Next j
-            test_r = FM151M_Cipher(m, tagcmd(0), tagback(0))
+            test_r = FM151M_Cipher(dev_no, tagcmd(0), tagback(0))
             If test_r <> 0 Then
                 result_a.Text = " Cipher加解密失败！"
                 tagcmd(0) = 2      '释放模块
                 tagcmd(4) = 0
-                FM151M_Cipher(m, tagcmd(0), tagback(0))
+                FM151M_Cipher(dev_no, tagcmd(0), tagback(0))
                 Exit Sub
             End If
             word_len = tagback(0)
@@ -355,7 +355,7 @@ Friend Class FM151M_Cipher_A
             word_len = 8
         End If
         tagcmd(4) = 0
-        test_r = FM151M_Cipher(m, tagcmd(0), tagback(0))
+        test_r = FM151M_Cipher(dev_no, tagcmd(0), tagback(0))
         If test_r <> 0 Then
             result_a.Text = " Cipher 释放失败！"
             Exit Sub

@@ -10,19 +10,19 @@ Friend Class GB_TAG_Access_Key
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		
 		Dim ret As Integer
-		Dim pc_str As String
-		Dim pc As Integer
+		Dim pc_id_text As String
+		Dim dev_no As Integer
 		Dim bank As Byte
 		Dim ID_access_pwd As Byte
 		
 		
 		' The four spaces make sure Mid below always gets two characters, even when pc_id holds
 		' fewer.
-		pc_str = RFID08.pc_id.Text & "    "
+		pc_id_text = RFID08.pc_id.Text & "    "
 		
 		' Only the first two characters are read, as one hex byte. For example, "3000" gives
 		' "&H30", which is 48. Val stops at the first non-hex character.
-		pc = Val("&H" & Mid(pc_str, 1, 2))
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		
 		' Area numbers run TID 0, code 1, safe 2, then user areas 1 to 16 as 3 to 18. If no button
 		' is checked, bank stays 0.
@@ -80,7 +80,7 @@ Friend Class GB_TAG_Access_Key
 		
 		' The parentheses pass copies, so the call cannot change these locals even through ByRef
 		' parameters. A return of 0 means success, and any other value means failure.
-		ret = GB_Access_Proc((pc), (bank), (ID_access_pwd))
+		ret = GB_Access_Proc((dev_no), (bank), (ID_access_pwd))
 		If ret = 0 Then
 			Result.Text = " 密码校验成功！ "
 		Else

@@ -5,19 +5,19 @@ Partial Friend Class GB_TAG_Edit_Pwd
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		Dim errorcode As Integer
 		Dim i As Integer
-		Dim ss As Integer
+		Dim dev_no As Integer
 		Dim buffer(100) As Byte
 		Dim temp_str As String
 		Dim rufidatatest(4) As Byte
 		Dim previous_data(4) As Byte
-		Dim tid_str_old As String
+		Dim pc_id_text As String
 
 		' The trailing spaces make sure Mid has characters to take even when pc_id is empty. Val
 		' then yields 0 instead of failing.
-		tid_str_old = (RFID08.pc_id.Text) & "    "
+		pc_id_text = (RFID08.pc_id.Text) & "    "
 
-		' ss is the first two characters of pc_id read as hex. For example, "30..." gives 48.
-		ss = CInt(Val("&H" & Mid(tid_str_old, 1, 2)))
+		' dev_no is the first two characters of pc_id read as hex. For example, "30..." gives 48.
+		dev_no = CInt(Val("&H" & Mid(pc_id_text, 1, 2)))
 
 
 		' Area index: 0 is the info area, 1 the code area, 2 the security area, and 3 to 18 are
@@ -99,7 +99,7 @@ Partial Friend Class GB_TAG_Edit_Pwd
 
 		' buffer(0) holds the area index, buffer(1..4) the first password and buffer(5..8) the
 		' second, each most significant byte first.
-		errorcode = GB_Edit_TAG_Pwd(ss, buffer(0))
+		errorcode = GB_Edit_TAG_Pwd(dev_no, buffer(0))
 
 		' 0 means success. 1 is a failure with no detail. Any other value also shows a code.
 		If errorcode = 0 Then

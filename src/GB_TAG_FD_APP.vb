@@ -18,13 +18,13 @@ Friend Class GB_TAG_FD_APP
 		Dim ret As Integer
 		Dim str1 As String
 		Dim str2 As String
-		Dim no As String
+		Dim pc_id_text As String
 		Dim dev_no As Integer
 		Dim temp(20) As Byte
-		no = RFID08.pc_id.Text & "    "
+		pc_id_text = RFID08.pc_id.Text & "    "
 		' The device number is the first two characters of RFID08.pc_id read as hex, e.g. "1F"
 		' gives 31.
-		dev_no = Val("&H" & Mid(no, 1, 2))
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		
 		' GB_Get_SecPara fills temp from index 0. temp(0) is the byte count, bytes 1 to 6 are the
 		' security parameters, and bytes 7 to temp(0) are the TID. The buffer holds indices 0 to
@@ -58,11 +58,11 @@ Friend Class GB_TAG_FD_APP
 	Private Sub Command10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command10.Click
 		Dim i As Integer
 		Dim ret As Integer
-		Dim no As String
+		Dim pc_id_text As String
 		Dim dev_no As Integer
 		Dim temp(6) As Byte
-		no = RFID08.pc_id.Text & "    "
-		dev_no = Val("&H" & Mid(no, 1, 2))
+		pc_id_text = RFID08.pc_id.Text & "    "
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		
 		For i = 0 To 5
 			' Appending twelve zeros fills all six bytes when fewer than 12 digits are typed, e.g.
@@ -95,11 +95,11 @@ Friend Class GB_TAG_FD_APP
 		
 		Dim i As Integer
 		Dim ret As Integer
-		Dim no As String
+		Dim pc_id_text As String
 		Dim dev_no As Integer
 		Dim temp(6) As Byte
-		no = RFID08.pc_id.Text & "    "
-		dev_no = Val("&H" & Mid(no, 1, 2))
+		pc_id_text = RFID08.pc_id.Text & "    "
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		For i = 0 To 3
 			' The four password bytes are padded the same way. An odd digit count shifts the last
 			' nibble, e.g. "ABC" gives AB C0 00 00.
@@ -123,11 +123,11 @@ Friend Class GB_TAG_FD_APP
 	Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command5.Click
 		Dim i As Integer
 		Dim ret As Integer
-		Dim no As String
+		Dim pc_id_text As String
 		Dim dev_no As Integer
 		Dim temp(6) As Byte
-		no = RFID08.pc_id.Text & "    "
-		dev_no = Val("&H" & Mid(no, 1, 2))
+		pc_id_text = RFID08.pc_id.Text & "    "
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		For i = 0 To 3
 			' Pwd_Write is read like the check password: four bytes, right-padded with zeros.
 			temp(i) = Val("&h" & Mid(Trim(Pwd_Write.Text & "00000000"), i * 2 + 1, 2))
@@ -145,11 +145,11 @@ Friend Class GB_TAG_FD_APP
 	Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command6.Click
 		Dim i As Integer
 		Dim ret As Integer
-		Dim no As String
+		Dim pc_id_text As String
 		Dim dev_no As Integer
 		Dim temp(6) As Byte
-		no = RFID08.pc_id.Text & "    "
-		dev_no = Val("&H" & Mid(no, 1, 2))
+		pc_id_text = RFID08.pc_id.Text & "    "
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		' A lock value of 0 selects writable and 1 selects read-only.
 		If Sec_Write_Enable.Checked Then
 			temp(0) = 0
@@ -171,11 +171,11 @@ Friend Class GB_TAG_FD_APP
 		Dim ret As Integer
 		Dim str1 As String
 		Dim str2 As String
-		Dim no As String
+		Dim pc_id_text As String
 		Dim dev_no As Integer
 		Dim temp(20) As Byte
-		no = RFID08.pc_id.Text & "    "
-		dev_no = Val("&H" & Mid(no, 1, 2))
+		pc_id_text = RFID08.pc_id.Text & "    "
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		
 		ret = GB_FD_Cust_Lock_Info(dev_no, temp(0))
 		If ret = 0 Then
@@ -199,11 +199,11 @@ Friend Class GB_TAG_FD_APP
 	
 	Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command8.Click
 		Dim ret As Integer
-		Dim no As String
+		Dim pc_id_text As String
 		Dim dev_no As Integer
 		Dim temp(6) As Byte
-		no = RFID08.pc_id.Text & "    "
-		dev_no = Val("&H" & Mid(no, 1, 2))
+		pc_id_text = RFID08.pc_id.Text & "    "
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		
 		' The four characters of "Init" are passed as the command data.
 		temp(0) = Asc("I")
@@ -222,10 +222,10 @@ Friend Class GB_TAG_FD_APP
 	
 	Private Sub Command9_Click()
 		Dim ret As Integer
-		Dim no As String
+		Dim pc_id_text As String
 		Dim dev_no As Integer
-		no = RFID08.pc_id.Text & "    "
-		dev_no = Val("&H" & Mid(no, 1, 2))
+		pc_id_text = RFID08.pc_id.Text & "    "
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		ret = GB_Sec_Comm(dev_no)
 		If ret = 0 Then
 		Else

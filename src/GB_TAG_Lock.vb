@@ -5,8 +5,8 @@ Friend Class GB_TAG_Lock
     Inherits System.Windows.Forms.Form
 
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-        Dim str1 As String
-        Dim p_port As Integer
+        Dim pc_id_text As String
+        Dim dev_no As Integer
         Dim flength As Byte
         Dim err As Integer
         Dim i As Byte
@@ -15,13 +15,13 @@ Friend Class GB_TAG_Lock
         Dim p_config As Byte
         Dim p_action As Byte
 
-        ' The first two characters of the main form's pc_id text are read as the hex port number.
+        ' The first two characters of the main form's pc_id text are read as the hex reader number.
         ' The four trailing spaces keep Mid from coming up short when the text is one character or
         ' empty.
-        str1 = RFID08.pc_id.Text & "    "
+        pc_id_text = RFID08.pc_id.Text & "    "
 
         ' For example, "0C" gives 12. Text that is not hex gives 0.
-        p_port = Val("&H" & Mid(str1, 1, 2)) ' 串口号
+        dev_no = Val("&H" & Mid(pc_id_text, 1, 2)) ' 机器编号
 
         ' 初始化缓冲区
         For i = 0 To 4
@@ -103,7 +103,7 @@ Friend Class GB_TAG_Lock
         buffer(2) = p_action
 
 
-        err = GB_Lock_TAG(p_port, buffer(0))
+        err = GB_Lock_TAG(dev_no, buffer(0))
 
         If err = 0 Then
             result.Text = " 锁定标签成功！ "

@@ -22,7 +22,7 @@ Friend Class GB_TAG_Query
 	End Sub
 	
 	Private Sub Query_Read_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Query_Read.Click
-		Dim comad_id As Integer
+		Dim dev_no As Integer
 		Dim i7 As Integer
 		Dim i5 As Integer
 		Dim i As Integer
@@ -37,10 +37,10 @@ Friend Class GB_TAG_Query
 		id11 = RFID08.pc_id.Text & "    "
 		' The reader address is the first two hex characters of pc_id; the added spaces keep Mid
 		' working on shorter text.
-		comad_id = Val("&H" & Mid(id11, 1, 2))
+		dev_no = Val("&H" & Mid(id11, 1, 2))
 		' The mode is the leading digit of the combo text: 0, 1 or 2.
 		read_flag_i = Mid(read_flag.Text, 1, 1)
-		i7 = GB_Read_Tag_List(comad_id, read_flag_i, CInt(read_len.Text), buff(0))
+		i7 = GB_Read_Tag_List(dev_no, read_flag_i, CInt(read_len.Text), buff(0))
 		If i7 = 0 Then
 			outtag4 = buff(4)
 			out_num = buff(5)
@@ -86,11 +86,11 @@ Friend Class GB_TAG_Query
 	Private Sub Query_Start_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Query_Start.Click
 		Dim i7 As Object
 		Dim id11 As String
-		Dim comad_id As Integer
+		Dim dev_no As Integer
 		
 		id11 = RFID08.pc_id.Text & "    "
-		comad_id = Val("&H" & Mid(id11, 1, 2))
-		i7 = GB_Query_ON(comad_id)
+		dev_no = Val("&H" & Mid(id11, 1, 2))
+		i7 = GB_Query_ON(dev_no)
 		If i7 = 0 Then
 			result.Text = " 启动轮询成功！ "
 		Else

@@ -6,18 +6,18 @@ Partial Friend Class GB_TAG_Read
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         Dim Status As Integer
         Dim i As Byte
-        Dim pc As Integer
+        Dim dev_no As Integer
         Dim data_p(5) As Byte
         Dim id_buff(255) As Byte
         Dim rt1 As String
         Dim rt2 As String
         Dim m_len As Byte
-        Dim temp As String
+        Dim pc_id_text As String
         Dim m_type As Byte
 
-        temp = RFID08.pc_id.Text & "    "
+        pc_id_text = RFID08.pc_id.Text & "    "
         ' The first two characters of pc_id are read as a hex byte and passed with every read.
-        pc = Val("&H" & Mid(temp, 1, 2))
+        dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
         If M_Tid.Checked Then
             m_type = 0
         ElseIf M_Code.Checked Then
@@ -88,7 +88,7 @@ Partial Friend Class GB_TAG_Read
 
         ' On success, id_buff(0) holds the count of data bytes and the bytes follow it. On
         ' failure, id_buff(0) holds the error code shown below.
-        Status = GB_Read_TAG(pc, data_p(0), id_buff(0))
+        Status = GB_Read_TAG(dev_no, data_p(0), id_buff(0))
         If Status = 0 Then
             rt1 = ""
             m_len = id_buff(0)

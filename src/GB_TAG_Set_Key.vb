@@ -7,9 +7,9 @@ Option Explicit On
 Friend Class GB_TAG_Set_Key
 	Inherits System.Windows.Forms.Form
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
-		Dim mComAddr, result_num As Integer
+		Dim dev_no, result_num As Integer
 		Dim i As Integer
-		Dim temp_epc As String
+		Dim pc_id_text As String
 		Dim kl As Byte
 		Dim mBank_Set As Byte
 		' Each array has elements 0 to 4, but only 0 to 3 are filled.
@@ -17,8 +17,8 @@ Friend Class GB_TAG_Set_Key
 
 		' Padding guarantees Mid has two characters to read even when the field is short; the
 		' reader address comes from its first two hex digits.
-		temp_epc = RFID08.pc_id.Text + "    "
-		mComAddr = Val("&H" & Mid(temp_epc, 1, 2))
+		pc_id_text = RFID08.pc_id.Text + "    "
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		' 0 sends the password only; 1 also stores it in the reader.
 		If Password_FLAG.CheckState = System.Windows.Forms.CheckState.Unchecked Then
 			kl = 0 'Volt_YES
@@ -82,7 +82,7 @@ Friend Class GB_TAG_Set_Key
 		Next i
 
 		' Zero means success; any other return is reported as failure.
-		result_num = GB_Set_Pwd(mComAddr, kl, mBank_Set, AccessPassword(0), KillPassword(0)) '设置密码
+		result_num = GB_Set_Pwd(dev_no, kl, mBank_Set, AccessPassword(0), KillPassword(0)) '设置密码
 		If result_num = 0 Then
 			Result_a.Text = " 密码设置成功！ "
 		Else

@@ -6,17 +6,17 @@ Friend Class GB_TAG_Wake
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		Dim CallType As Integer
 		Dim cc As Byte
-		Dim Port As Integer
+		Dim dev_no As Integer
 		Dim wr_data(48) As Byte
 		Dim rd_data(48) As Byte
 		Dim rd_data_len As Byte
 		Dim wdatatlis As String
-		Dim PCID As String
+		Dim pc_id_text As String
 		
-		PCID = RFID08.pc_id.Text & "    "
+		pc_id_text = RFID08.pc_id.Text & "    "
 		' The padding keeps Mid from running short on a short ID; the first two characters are
-		' read as a hex port number.
-		Port = CInt(Val("&H" & Mid(PCID, 1, 2)))
+		' read as a hex reader number.
+		dev_no = CInt(Val("&H" & Mid(pc_id_text, 1, 2)))
 		
 		Dim btAddress, bytText As String
         Dim MaskType As Byte
@@ -102,7 +102,7 @@ Friend Class GB_TAG_Wake
 
         ' Layout: area code, address high, address low, bit length, then the mask bytes. A return
         ' of 0 means success.
-        CallType = GB_Wake_TAG(Port, wr_data(0), rd_data(0))
+        CallType = GB_Wake_TAG(dev_no, wr_data(0), rd_data(0))
         If CallType = 0 Then
 
             result.Text = " 唤醒标签成功！ "

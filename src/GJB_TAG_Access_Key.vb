@@ -4,15 +4,15 @@ Friend Class GJB_TAG_Access_Key
 	Inherits System.Windows.Forms.Form
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-		Dim PC_Bytes As Integer
-        Dim pc_tmp As String
+		Dim dev_no As Integer
+        Dim pc_id_text As String
         Dim Pwd_Type As Byte
         Dim Result1 As Integer
 		
-		pc_tmp = RFID08.PC_ID.Text + "    "
-		' The first two characters of the PC field are read as a hex byte, e.g. "3000" gives &H30
+		pc_id_text = RFID08.pc_id.Text + "    "
+		' The first two characters of pc_id are read as a hex byte, e.g. "3000" gives &H30
 		' = 48.
-		PC_Bytes = Val("&H" & Mid(pc_tmp, 1, 2))
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 
 		If Read_Pwd.Checked = True Then
 			Pwd_Type = 0
@@ -28,7 +28,7 @@ Friend Class GJB_TAG_Access_Key
 			Pwd_Type = 0
 		End If
 		
-        Result1 = GJB_Access_Proc(PC_Bytes, Pwd_Type)
+        Result1 = GJB_Access_Proc(dev_no, Pwd_Type)
 
         ' Only a zero return counts as success.
         If Result1 = 0 Then

@@ -5,15 +5,15 @@ Friend Class GJB_TAG_Lock
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         Dim result1 As Integer
         Dim C As Byte
-        Dim i As Integer
+        Dim dev_no As Integer
         Dim data_in(6) As Byte
         Dim data1, data2 As Byte
 
-        Dim my_data As String
+        Dim pc_id_text As String
         ' Padding keeps Mid returning two characters for short text; only the first two are read
-        ' as hex, e.g. "3A..." gives i = 58.
-        my_data = RFID08.pc_id.Text & "    "
-        i = Val("&H" & Mid(my_data, 1, 2))
+        ' as hex, e.g. "3A..." gives dev_no = 58.
+        pc_id_text = RFID08.pc_id.Text & "    "
+        dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
         For C = 0 To 4
             data_in(C) = &H0s
         Next 
@@ -47,7 +47,7 @@ Friend Class GJB_TAG_Lock
         End If
         data_in(1) = data2
 
-        result1 = GJB_Lock_TAG(i, data_in(0))
+        result1 = GJB_Lock_TAG(dev_no, data_in(0))
         If result1 = &H0s Then
             result.Text = " 锁定标签成功！ "
         ElseIf result1 = &H1s Then

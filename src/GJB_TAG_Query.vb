@@ -24,22 +24,22 @@ Friend Class GJB_TAG_Query
 		Dim k, n, i As Integer
 		Dim j As Short
 		Dim len As Short
-		Dim h_pc_id As String
+		Dim pc_id_text As String
 		Dim lp_tagdata(2560) As Byte
 		Dim each_list As String
-		Dim pc_id As Integer
+		Dim dev_no As Integer
 		Dim each_data As String
 		Dim len1 As Byte
 		Dim read_falg As Byte
 		
-		h_pc_id = RFID08.pc_id.Text & "    "
+		pc_id_text = RFID08.pc_id.Text & "    "
 		
-		pc_id = Val("&H" & Mid(h_pc_id, 1, 2))
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		
 		' The flag is the leading digit of the chosen item: 0, 1 or 2.
 		read_falg = CByte(Mid(read_flag.Text, 1, 1))
 		
-		n = GJB_Read_Tag_List(pc_id, read_falg, CInt(read_len.Text), lp_tagdata(0))
+		n = GJB_Read_Tag_List(dev_no, read_falg, CInt(read_len.Text), lp_tagdata(0))
 		If n = 0 Then
 			' Byte 4 is this batch's tag count; records from byte 5 are a length byte, then that
 			' many bytes.
@@ -86,13 +86,13 @@ Friend Class GJB_TAG_Query
 	
 	Private Sub Query_Start_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Query_Start.Click
 		Dim n As Integer
-		Dim pc_id As Integer
-		Dim h_pc_id As String
-		h_pc_id = RFID08.pc_id.Text & "    "
+		Dim dev_no As Integer
+		Dim pc_id_text As String
+		pc_id_text = RFID08.pc_id.Text & "    "
 		
-		pc_id = Val("&H" & Mid(h_pc_id, 1, 2))
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		
-		n = GJB_Query_ON(pc_id)
+		n = GJB_Query_ON(dev_no)
 		If n = 0 Then
 			result.Text = " 启动轮询成功！ "
 		Else

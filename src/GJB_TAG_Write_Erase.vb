@@ -6,17 +6,17 @@ Friend Class GJB_TAG_Write_Erase
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		
-		Dim tmp_p As Integer
+		Dim dev_no As Integer
 		Dim tmp_ret As Integer
         Dim tmp As Integer
         Dim arr_Write_par(6) As Byte
         Dim tmp_x As String
 
-        Dim PC_handle As String
+        Dim pc_id_text As String
 		' Four spaces are appended so Mid always has two characters to read, even when pc_id is
-		' empty or shorter; "1A..." gives handle 26, and blank text gives 0.
-		PC_handle = RFID08.pc_id.Text & "    "
-		tmp_p = Val("&H" & Mid(PC_handle, 1, 2))
+		' empty or shorter; "1A..." gives dev_no 26, and blank text gives 0.
+		pc_id_text = RFID08.pc_id.Text & "    "
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		
 		
 		' Area codes are 0 for TID, 1 for code, 2 for safe and 3 for user; 3 is also used when no
@@ -51,7 +51,7 @@ Friend Class GJB_TAG_Write_Erase
         tmp_x = Mid("0000" & tmp_x, Len("0000" & tmp_x) - 1, 2)
         arr_Write_par(4) = Val("&h" & tmp_x)
 
-        tmp_ret = GJB_Erase_TAG(tmp_p, arr_Write_par(0))
+        tmp_ret = GJB_Erase_TAG(dev_no, arr_Write_par(0))
 		
 		
 		' A return of 0 means success and 1 means failure; any other value also shows

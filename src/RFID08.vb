@@ -29,7 +29,7 @@ Partial Friend Class RFID08
         Dim j As Integer
         Dim unr As Byte
         Dim Ping1(4), Ping2(4) As Byte
-        Dim add As Integer
+        Dim dev_no As Integer
         Dim pwd_flag As Byte
         Dim NBY As Byte
         Dim hh As Byte
@@ -38,7 +38,7 @@ Partial Friend Class RFID08
 
         '--------------- 设置GB密码-------------------------------
 
-        add = &HFF   '全地址命令
+        dev_no = &HFF   '全地址命令
         pwd_flag = 1     '设置访问密码
         unr = 3   'GB 密码长度
 
@@ -52,7 +52,7 @@ Partial Friend Class RFID08
 
         ' Each step below runs even if an earlier one failed, so the list shows one result line
         ' per step.
-        status = GB_Set_Pwd(add, pwd_flag, unr, Ping1(0), Ping2(0))
+        status = GB_Set_Pwd(dev_no, pwd_flag, unr, Ping1(0), Ping2(0))
 
         If status = 0 Then
 
@@ -77,7 +77,7 @@ Partial Friend Class RFID08
         work_para(6) = 27
         work_para(7) = 4
 
-        status = Set_Work_Param(add, work_para(0))
+        status = Set_Work_Param(dev_no, work_para(0))
 
         If status = 0 Then
 
@@ -97,7 +97,7 @@ Partial Friend Class RFID08
         bbb(1) = 0
         bbb(2) = 0
         bbb(3) = 0
-        status = GB_Wake_TAG(add, bbb(0), tag_id(0))
+        status = GB_Wake_TAG(dev_no, bbb(0), tag_id(0))
 
         If status = 0 Then
 
@@ -135,7 +135,7 @@ Partial Friend Class RFID08
         bb1 = 3  'GB 带密码保护的标签
         access = 0 '读
 
-        status = GB_Access_Proc(add, bb1, access)
+        status = GB_Access_Proc(dev_no, bb1, access)
 
         If status = 0 Then
 
@@ -148,7 +148,7 @@ Partial Friend Class RFID08
         bb1 = 3
         access = 1 '写
 
-        status = GB_Access_Proc(add, bb1, access)
+        status = GB_Access_Proc(dev_no, bb1, access)
 
         If status = 0 Then
 
@@ -181,7 +181,7 @@ Partial Friend Class RFID08
         Next j
 
 
-        status = GB_Write_TAG(add, bb2(0))
+        status = GB_Write_TAG(dev_no, bb2(0))
 
         If status = 0 Then
 
@@ -208,7 +208,7 @@ Partial Friend Class RFID08
         bc1(3) = 0 '不加密
         bc1(4) = 8 '长度
 
-        status = GB_Read_TAG(add, bc1(0), tag_id(0))
+        status = GB_Read_TAG(dev_no, bc1(0), tag_id(0))
 
         If status = 0 Then
             id_str = ""
@@ -234,7 +234,7 @@ Partial Friend Class RFID08
 
         '-------------------休眠标签----------------------------------
 
-        status = GB_Halt_TAG(add)
+        status = GB_Halt_TAG(dev_no)
         If status = 0 Then
 
             List1.Items.Add(" 休眠标签成功！ ")
@@ -252,14 +252,14 @@ Partial Friend Class RFID08
 
         List1.Items.Clear()
         Dim j As Integer
-        Dim i As Integer
+        Dim dev_no As Integer
         Dim Ping(4), Ping1(4), Ping2(4), Ping22(4) As Byte
         Dim gjb_pwd(16) As Byte
 
         '--------------- 设置GJB密码-------------------------------
 
 
-        i = &HFF   '全地址命令
+        dev_no = &HFF   '全地址命令
         Dim pwd_flag As Byte
 
         pwd_flag = 1     '设置访问密码
@@ -270,7 +270,7 @@ Partial Friend Class RFID08
 
         ' The GJB password is 16 zero bytes, unlike the 4-byte passwords used in the GB and EPC
         ' tests.
-        status = GJB_Set_Pwd(i, pwd_flag, gjb_pwd(0))
+        status = GJB_Set_Pwd(dev_no, pwd_flag, gjb_pwd(0))
 
         If status = 0 Then
 
@@ -294,7 +294,7 @@ Partial Friend Class RFID08
         work_para(6) = 27
         work_para(7) = 4
 
-        status = Set_Work_Param(i, work_para(0))
+        status = Set_Work_Param(dev_no, work_para(0))
 
         If status = 0 Then
 
@@ -318,7 +318,7 @@ Partial Friend Class RFID08
 
         ' Same wake request as GB (four zero bytes); the EPC test sends 1 as the first byte
         ' instead.
-        status = GJB_Wake_TAG(i, BBB(0), tag_id(0))
+        status = GJB_Wake_TAG(dev_no, BBB(0), tag_id(0))
 
         If status = 0 Then
 
@@ -351,7 +351,7 @@ Partial Friend Class RFID08
 
         access = 0 '读
 
-        status = GJB_Access_Proc(i, access)
+        status = GJB_Access_Proc(dev_no, access)
 
         If status = 0 Then
 
@@ -363,7 +363,7 @@ Partial Friend Class RFID08
         '-------------------------------写密码校验-----------------
         access = 1 '写
 
-        status = GJB_Access_Proc(i, access)
+        status = GJB_Access_Proc(dev_no, access)
 
         If status = 0 Then
 
@@ -396,7 +396,7 @@ Partial Friend Class RFID08
         Next j
 
 
-        status = GJB_Write_TAG(i, bb2(0))
+        status = GJB_Write_TAG(dev_no, bb2(0))
 
         If status = 0 Then
 
@@ -420,7 +420,7 @@ Partial Friend Class RFID08
         bc1(3) = 0 '不加密
         bc1(4) = 8 '长度
 
-        status = GJB_Read_TAG(i, bc1(0), tag_id(0))
+        status = GJB_Read_TAG(dev_no, bc1(0), tag_id(0))
 
         If status = 0 Then
             id_str = ""
@@ -447,7 +447,7 @@ Partial Friend Class RFID08
 
         '-------------------休眠标签----------------------------------
 
-        status = GJB_Halt_TAG(i)
+        status = GJB_Halt_TAG(dev_no)
         If status = 0 Then
 
             List1.Items.Add(" 休眠标签成功！ ")
@@ -463,12 +463,12 @@ Partial Friend Class RFID08
     Private Sub EPC_Test_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EPC_Test.Click
         'This is a test for EPC Tag
         Dim j As Integer
-        Dim i As Integer
+        Dim dev_no As Integer
         Dim Ping(4), Ping1(4) As Byte
         List1.Items.Clear()
         '--------------- 设置EPC密码-------------------------------
 
-        i = &HFF   '全地址命令
+        dev_no = &HFF   '全地址命令
         Dim flag As Byte
         flag = 1     '设置访问密码
 
@@ -480,7 +480,7 @@ Partial Friend Class RFID08
             Ping1(j) = 0
         Next j
 
-        status = EPC_Set_Pwd(i, flag, Ping(0), Ping1(0))
+        status = EPC_Set_Pwd(dev_no, flag, Ping(0), Ping1(0))
 
         If status = 0 Then
 
@@ -505,7 +505,7 @@ Partial Friend Class RFID08
         work_para(6) = 27
         work_para(7) = 4
 
-        status = Set_Work_Param(i, work_para(0))
+        status = Set_Work_Param(dev_no, work_para(0))
 
         If status = 0 Then
 
@@ -521,14 +521,14 @@ Partial Friend Class RFID08
         Dim str_add As String
         Dim hh As Integer
 
-        i = &HFF
+        dev_no = &HFF
         ' The EPC wake sends 1 as the first byte where GB and GJB send 0.
         BBB(0) = 1
         BBB(1) = 0
         BBB(2) = 0
         BBB(3) = 0
 
-        status = EPC_Wake_TAG(i, BBB(0), RB(0))
+        status = EPC_Wake_TAG(dev_no, BBB(0), RB(0))
 
         If status = 0 Then
             Dim idlen As Byte
@@ -550,7 +550,7 @@ Partial Friend Class RFID08
 
         '------------------ 密码校验 ------------------------------
 
-        status = EPC_Access_Proc(i)
+        status = EPC_Access_Proc(dev_no)
 
         If status = 0 Then
 
@@ -578,7 +578,7 @@ Partial Friend Class RFID08
             bb1(j + 3) = &HFF
         Next j
 
-        status = EPC_Write_TAG(i, bb1(0))
+        status = EPC_Write_TAG(dev_no, bb1(0))
 
         If status = 0 Then
 
@@ -608,7 +608,7 @@ Partial Friend Class RFID08
             bb1(j + 3) = &H11
         Next j
 
-        status = EPC_Write_Block_TAG(i, bb1(0))
+        status = EPC_Write_Block_TAG(dev_no, bb1(0))
 
         If status = 0 Then
 
@@ -633,7 +633,7 @@ Partial Friend Class RFID08
         bc1(1) = 0
         bc1(2) = 8
 
-        status = EPC_Read_TAG(i, bc1(0), bc2(0))
+        status = EPC_Read_TAG(dev_no, bc1(0), bc2(0))
 
         If status = 0 Then
             Dim hh1 As Integer
@@ -656,7 +656,7 @@ Partial Friend Class RFID08
 
         '-------------------休眠标签---------------------------------
 
-        status = EPC_Halt_TAG(i)
+        status = EPC_Halt_TAG(dev_no)
 
         If status = 0 Then
 
@@ -708,17 +708,17 @@ Partial Friend Class RFID08
     End Sub
 
     Private Sub Reseta_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Reseta.Click
-        Dim ID As Integer
+        Dim dev_no As Integer
 
         ' Appending spaces ensures Mid always has two characters, even for an empty or one-digit
         ' entry. For example, "A" gives "&HA " and an ID of 10; "FF" gives 255.
         pc_id.Text = pc_id.Text + "    "
-        ID = Val("&H" + Mid(pc_id.Text, 1, 2))
+        dev_no = Val("&H" + Mid(pc_id.Text, 1, 2))
 
 
         ' The list is cleared only on success; on failure the message is appended to the existing
         ' lines.
-        status = DeviceReset(ID)
+        status = DeviceReset(dev_no)
 
         If status = 0 Then
 
@@ -735,7 +735,7 @@ Partial Friend Class RFID08
 
     Private Sub lampa_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lampa.Click
         Dim pon, ton, toff, nn As Integer
-        Dim ID As Integer
+        Dim dev_no As Integer
 
 
         pon = 7
@@ -743,10 +743,10 @@ Partial Friend Class RFID08
         toff = 20
         nn = 3
         pc_id.Text = pc_id.Text + "    "
-        ID = Val("&H" + Mid(pc_id.Text, 1, 2))
+        dev_no = Val("&H" + Mid(pc_id.Text, 1, 2))
 
         ' Fixed values are sent for every press; nothing on the form changes them.
-        status = ALARM(ID, pon, ton, toff, nn)
+        status = ALARM(dev_no, pon, ton, toff, nn)
         If status = 0 Then
 
             List1.Items.Clear()
@@ -886,7 +886,7 @@ Partial Friend Class RFID08
     ''' </summary>
     Public Sub lianjie()
 
-        Dim port1, baud1, ID As Integer
+        Dim port1, baud1, dev_no As Integer
         If PORT.Text = "USB" Then
             ' USB uses code &H20. COMn uses n-1, so COM1 gives 0 and COM10 gives 9.
             port1 = &H20
@@ -920,10 +920,10 @@ Partial Friend Class RFID08
         baud1 = BaudRate.Text
 
         pc_id.Text = pc_id.Text + "    "
-        ID = Val("&H" + Mid(pc_id.Text, 1, 2))
+        dev_no = Val("&H" + Mid(pc_id.Text, 1, 2))
         List1.Items.Clear()
 
-        status = LinkCom(ID, port1, baud1)
+        status = LinkCom(dev_no, port1, baud1)
         If status = 0 Then
 
             lampa.Enabled = True

@@ -10,10 +10,10 @@ Friend Class Set_Device_Work
 	Private Sub Read_a_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Read_a.Click
 		Dim status As Integer
 		Dim work_para(10) As Byte
-		Dim comnum As Integer, t As Byte
+		Dim dev_no As Integer, t As Byte
 		Dim S As String
-		comnum = Val("&H" & Mid(RFID08.pc_id.Text & "    ", 1, 2))
-		status = Get_Work_Param(comnum, work_para(0))
+		dev_no = Val("&H" & Mid(RFID08.pc_id.Text & "    ", 1, 2))
+		status = Get_Work_Param(dev_no, work_para(0))
 		If status = 0 Then
 			S = ""
 			For t = 0 To 7
@@ -29,13 +29,13 @@ Friend Class Set_Device_Work
 	Private Sub Write_a_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Write_a.Click
 		Dim status As Integer
 		Dim work_para(10) As Byte
-		Dim comnum As Integer, t As Byte
-		comnum = Val("&H" & Mid(RFID08.pc_id.Text & "    ", 1, 2))
+		Dim dev_no As Integer, t As Byte
+		dev_no = Val("&H" & Mid(RFID08.pc_id.Text & "    ", 1, 2))
 		For t = 0 To 7
 			' Short input is padded with zeros on the right.
 			work_para(t) = Val("&h" & Mid(Trim(Work_Data.Text & "0000000000000000"), t * 2 + 1, 2))
 		Next t
-		status = Set_Work_Param(comnum, work_para(0))
+		status = Set_Work_Param(dev_no, work_para(0))
 		If status = 0 Then
 			Result.Text = " 写参数数据成功！ "
 		Else

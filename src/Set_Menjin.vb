@@ -1,16 +1,16 @@
 Public Class Set_Menjin
     Private Sub Yread_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Yread.Click
-        Dim pc As Integer
+        Dim dev_no As Integer
         Dim checkrtn As Integer
         Dim readerParam(10) As Byte
         ' The padding means Mid below always gets two characters, even when the id box is empty.
-        Dim pcid As String = RFID08.pc_id.Text + "    "
+        Dim pc_id_text As String = RFID08.pc_id.Text + "    "
 
         ' Any runtime error shows the failure message and restores the cursor.
         On Error GoTo err_Renamed
         ' Only the first two characters are read as hex, so an id of "1A05" gives 26.
-        pc = Val("&H" + Mid(pcid, 1, 2))
-        checkrtn = Get_Menjin_Param(pc, readerParam(0))
+        dev_no = Val("&H" + Mid(pc_id_text, 1, 2))
+        checkrtn = Get_Menjin_Param(dev_no, readerParam(0))
         If checkrtn = 0 Then
             result.Text = " 读门禁读卡头参数成功！ "
         Else
@@ -58,12 +58,12 @@ err_Renamed:
     Private Sub ywrite_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ywrite.Click
 
         Dim checkrtn As Integer
-        Dim pc As Integer
+        Dim dev_no As Integer
         Dim readerParam(48) As Byte
-        Dim pcid As String = RFID08.pc_id.Text + "    "
+        Dim pc_id_text As String = RFID08.pc_id.Text + "    "
 
         Dim bknum As String
-        pc = Val("&H" + Mid(pcid, 1, 2))
+        dev_no = Val("&H" + Mid(pc_id_text, 1, 2))
         If reader_enable.CheckState = System.Windows.Forms.CheckState.Unchecked Then
             readerParam(0) = 0
         Else
@@ -88,7 +88,7 @@ err_Renamed:
         ' its digit 0 to 4.
         readerParam(4) = Mid(outputformat.Text, 1, 1)
 
-        checkrtn = Set_Menjin_Param(pc, readerParam(0))
+        checkrtn = Set_Menjin_Param(dev_no, readerParam(0))
         If checkrtn = 0 Then
             result.Text = " 写门禁读卡头参数成功！ "
 

@@ -8,9 +8,9 @@ Friend Class WriteNo
 
 	Private Sub Write_a_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Write_a.Click
 		Dim status As Integer
-		Dim comnum As Integer
-		comnum = Val("&H" & Mid(RFID08.pc_id.Text & "    ", 1, 2))
-		status = WriteDeviceNo(comnum, Val("&H" & New_No.Text))
+		Dim dev_no As Integer
+		dev_no = Val("&H" & Mid(RFID08.pc_id.Text & "    ", 1, 2))
+		status = WriteDeviceNo(dev_no, Val("&H" & New_No.Text))
 		If status = 0 Then
 			Result.Text = " 写设备号成功！ "
 		Else

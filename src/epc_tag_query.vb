@@ -22,7 +22,7 @@ Friend Class EPC_TAG_Query
 	End Sub
 
     Private Sub Query_Read_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Query_Read.Click
-        Dim port_adr As Integer
+        Dim dev_no As Integer
         Dim s As String
         Dim r_data(2560) As Byte
         Dim reads As Byte
@@ -32,11 +32,11 @@ Friend Class EPC_TAG_Query
         result.Text = ""
         s = RFID08.pc_id.Text & "    "
         ' The trailing spaces keep Mid from running short; the first two characters are read as a
-        ' hex port address, e.g. "1F" gives 31.
-        port_adr = Val("&H" & Mid(s, 1, 2))
+        ' hex reader number, e.g. "1F" gives 31.
+        dev_no = Val("&H" & Mid(s, 1, 2))
         ' The leading digit of the chosen entry is the read mode sent to the reader: 0, 1 or 2.
         Dim b_list As Byte = Mid(read_flag.Text, 1, 1)
-        ii = EPC_Read_Tag_List(port_adr, b_list, read_len.Text, r_data(0))
+        ii = EPC_Read_Tag_List(dev_no, b_list, read_len.Text, r_data(0))
         If ii = 0 Then
             Dim n As Byte
             Dim m As Short
@@ -83,13 +83,13 @@ Friend Class EPC_TAG_Query
     End Sub
 
     Private Sub Query_Start_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Query_Start.Click
-        Dim port_adr As Integer
+        Dim dev_no As Integer
         Dim s As String
         Dim ii As Integer
         s = RFID08.pc_id.Text & "    "
-        port_adr = Val("&H" & Mid(s, 1, 2))
+        dev_no = Val("&H" & Mid(s, 1, 2))
 
-        ii = EPC_Query_ON(port_adr)
+        ii = EPC_Query_ON(dev_no)
         If ii = 0 Then
             result.Text = " 启动轮询成功！ "
         Else

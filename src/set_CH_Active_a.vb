@@ -27,15 +27,15 @@ Friend Class set_CH_Active_a
     Private Sub Read_a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Read_a.Click
         Dim status As Integer
         Dim CH_Active(8) As Byte
-        Dim id_work As String
-        Dim comnum As Integer, t As Byte
+        Dim pc_id_text As String
+        Dim dev_no As Integer, t As Byte
         Dim S, t1 As String
-        id_work = RFID08.pc_id.Text + "    "
-        ' The port number is the first two characters of the main window's pc_id text read as hex,
-        ' so "0A" gives 10.
-        comnum = Val("&H" & Mid(id_work, 1, 2))
+        pc_id_text = RFID08.pc_id.Text + "    "
+        ' The reader number is the first two characters of the main window's pc_id text read as
+        ' hex, so "0A" gives 10.
+        dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
         CH_Active(0) = CByte(Mid(National.Text, 1, 1))
-        status = Get_CH_Active(comnum, CH_Active(0))
+        status = Get_CH_Active(dev_no, CH_Active(0))
         ' A status of 0 means success.
         If status = 0 Then
             S = ""
@@ -61,10 +61,10 @@ Friend Class set_CH_Active_a
         Dim status As Integer
         Dim CH_Active(9) As Byte
         Dim CH_Data As String
-        Dim id_work As String
-        Dim comnum As Integer, t As Byte
-        id_work = RFID08.pc_id.Text + "    "
-        comnum = Val("&H" & Mid(id_work, 1, 2))
+        Dim pc_id_text As String
+        Dim dev_no As Integer, t As Byte
+        pc_id_text = RFID08.pc_id.Text + "    "
+        dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
         ' The region code is the first character of the combo text and must be a digit, or CByte
         ' throws.
         CH_Active(0) = CByte(Mid(National.Text, 1, 1))
@@ -76,7 +76,7 @@ Friend Class set_CH_Active_a
             CH_Active(t + 1) = Val("&h" + CH_Data)
             t = t + 1
         Loop
-        status = Set_CH_Active(comnum, CH_Active(0))
+        status = Set_CH_Active(dev_no, CH_Active(0))
         If status = 0 Then
             Result.Text = " 写参数数据成功！ "
         Else

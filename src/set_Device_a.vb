@@ -51,13 +51,13 @@ Friend Class set_Device_a
         BateRate = CInt(BaudRate.Text)
 
         pc_id.Text = pc_id.Text + "    "
-        Dim cid As Integer
+        Dim dev_no As Integer
         ' Appending four spaces ensures Mid always has two characters to take. "1A" gives &H1A =
         ' 26, and "5" gives "5 ", read as 5. The spaces stay in the box, but only the first two
         ' characters are ever read.
-        cid = Val("&H" & Mid(pc_id.Text, 1, 2))
+        dev_no = Val("&H" & Mid(pc_id.Text, 1, 2))
         List1.Items.Clear()
-        status = LinkCom(cid, portNo, BateRate)
+        status = LinkCom(dev_no, portNo, BateRate)
         ' The command buttons are enabled only when LinkCom returns 0.
         If status = 0 Then
             Set_BaudRate_A.Enabled = True
@@ -92,9 +92,9 @@ Friend Class set_Device_a
 
     Private Sub Device_Reset_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Device_Reset.Click
         pc_id.Text = pc_id.Text + "    "
-        Dim cid As Integer
-        cid = Val("&H" & Mid(pc_id.Text, 1, 2))
-        status = DeviceReset(cid)
+        Dim dev_no As Integer
+        dev_no = Val("&H" & Mid(pc_id.Text, 1, 2))
+        status = DeviceReset(dev_no)
         If status = 0 Then
             List1.Items.Clear()
             List1.Items.Add(" ")
@@ -154,9 +154,9 @@ Friend Class set_Device_a
         Dim BeepNo As Integer
         BeepNo = 3
         pc_id.Text = pc_id.Text + "    "
-        Dim cid As Integer
-        cid = Val("&H" & Mid(pc_id.Text, 1, 2))
-        status = ALARM(cid, mode, lampcode, BeepTi, BeepNo)
+        Dim dev_no As Integer
+        dev_no = Val("&H" & Mid(pc_id.Text, 1, 2))
+        status = ALARM(dev_no, mode, lampcode, BeepTi, BeepNo)
         If status = 0 Then
             List1.Items.Clear()
             List1.Items.Add(" ")
@@ -191,10 +191,10 @@ Friend Class set_Device_a
         Dim cnt As Byte
         Dim temp(30) As Byte
         pc_id.Text = pc_id.Text + "    "
-        Dim cid As Integer
-        cid = Val("&H" & Mid(pc_id.Text, 1, 2))
+        Dim dev_no As Integer
+        dev_no = Val("&H" & Mid(pc_id.Text, 1, 2))
 
-        status = GetDeviceInfo(cid, temp(0))
+        status = GetDeviceInfo(dev_no, temp(0))
         If status = 0 Then
             List1.Items.Clear()
             List1.Items.Add(" ")
@@ -215,15 +215,15 @@ Friend Class set_Device_a
     End Sub
 
     Private Sub Read_Device_No_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Read_Device_No.Click
-        Dim cid As Integer
+        Dim dev_no As Integer
         pc_id.Text = pc_id.Text + "    "
-        cid = Val("&H" & Mid(pc_id.Text, 1, 2))
+        dev_no = Val("&H" & Mid(pc_id.Text, 1, 2))
         Dim pc_NO As Byte
 
 
         Dim id As String
 
-        status = ReadDeviceNo(cid, pc_NO)
+        status = ReadDeviceNo(dev_no, pc_NO)
         If status = 0 Then
             List1.Items.Clear()
             List1.Items.Add(" ")
@@ -243,9 +243,9 @@ Friend Class set_Device_a
 
     Private Sub Restore_Factory_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Restore_Factory.Click
         pc_id.Text = pc_id.Text + "    "
-        Dim cid As Integer
-        cid = Val("&H" & Mid(pc_id.Text, 1, 2))
-        status = DeviceRestore(cid)
+        Dim dev_no As Integer
+        dev_no = Val("&H" & Mid(pc_id.Text, 1, 2))
+        status = DeviceRestore(dev_no)
         If status = 0 Then
             List1.Items.Clear()
             List1.Items.Add(" ")
@@ -264,8 +264,8 @@ Friend Class set_Device_a
         On Error GoTo hand
 
         pc_id.Text = pc_id.Text & "    "
-        Dim cid As Integer
-        cid = Val("&H" & Mid(pc_id.Text, 1, 2))
+        Dim dev_no As Integer
+        dev_no = Val("&H" & Mid(pc_id.Text, 1, 2))
 
         ' The code sent is not in ascending order. 19200 is 0, 38400 is 1, 57600 is 2, 9600 is 3
         ' and 115200 is 4. Unlisted text sends 3, which is 9600.
@@ -283,7 +283,7 @@ Friend Class set_Device_a
             i = 3
         End If
 
-        status = Set_Baud_Rate(cid, i)
+        status = Set_Baud_Rate(dev_no, i)
         ' After success the reader runs at the new rate. The current link must be made again at
         ' that rate before further commands.
         If status = 0 Then

@@ -17,8 +17,8 @@ Friend Class y_tcp_connect
 		Dim i As Byte
 		Dim ip_bits(4) As Byte
 		Dim buf_string() As String
-		Dim handle_string As Integer
-		handle_string = Val("&H" & Mid(RFID08.pc_id.Text & "    ", 1, 2))
+		Dim dev_no As Integer
+		dev_no = Val("&H" & Mid(RFID08.pc_id.Text & "    ", 1, 2))
 
 		' The mask keeps its dots, so the text splits into the four parts of the address.
 		buf_string = Split(ip_address.Text, ".")
@@ -26,7 +26,7 @@ Friend Class y_tcp_connect
 			ip_bits(i) = Val(buf_string(i)) And &HFF
 		Next i
 
-		k = TCP_LinkCom(handle_string, Val(port_address.Text), ip_bits(0))
+		k = TCP_LinkCom(dev_no, Val(port_address.Text), ip_bits(0))
 		If k = 0 Then
 			result.Text = " 设备联接成功！"
 			' The main window enables the same reader commands as after a link through 联接.

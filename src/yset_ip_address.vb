@@ -31,23 +31,23 @@ Public Class yset_ip_address
         ReDim s_result(6)
 
         Dim ff As Byte
-        Dim handle_string As Long
+        Dim dev_no As Long
 
 
         Dim ch1, ch2 As Byte
         Dim string_result(20) As Byte
         Dim Tmp_string, Result_string As String
 
-        Dim handle_end As String
-        handle_end = RFID08.pc_id.Text & "    "
+        Dim pc_id_text As String
+        pc_id_text = RFID08.pc_id.Text & "    "
 
         ' Only the first two characters of the reader ID text are used, parsed as hex. The four
         ' padding spaces make sure Mid always gets two characters.
-        handle_string = Val("&H" & Mid(handle_end, 1, 2))
+        dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 
         ' The call fills string_result from index 0 in this layout: bytes 0-3 gateway, 4-7 mask,
         ' 8-13 physical address, 14-17 IP, 18-19 port. The array has 21 elements.
-        k = Get_IP_Address(handle_string, string_result(0))
+        k = Get_IP_Address(dev_no, string_result(0))
 
         ' A return of 0 means success. Any other value leaves every field unchanged.
         If k = 0 Then '读取成功
@@ -170,13 +170,13 @@ Public Class yset_ip_address
         Dim ch1, ch2 As Byte
         Dim string_result(20) As Byte
         Dim ff2 As Byte
-        Dim handle_string As Long
+        Dim dev_no As Long
 
 
-        Dim handle_end As String
-        handle_end = RFID08.pc_id.Text & "    "
+        Dim pc_id_text As String
+        pc_id_text = RFID08.pc_id.Text & "    "
 
-        handle_string = Val("&H" & Mid(handle_end, 1, 2))
+        dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 
         '---------------准备参数
         buf_string = Split(gate_address.Text, ".")
@@ -267,7 +267,7 @@ Public Class yset_ip_address
         Next
 
         ' A return of 0 means the reader accepted the settings.
-        k2 = Set_IP_Address(handle_string, string_result(0))
+        k2 = Set_IP_Address(dev_no, string_result(0))
         If k2 = 0 Then
             Me.result.Text = " 设置读写器IP地址参数成功！ "
             '--------------------------------------------
