@@ -7,11 +7,11 @@ Friend Class EPC_TAG_Loop_Read
 		Dim retn_int As Integer
 		
 		Dim dev_no As Integer
-		Dim read_data(4) As Byte
-		Dim TAG_ID(48) As Byte
-		Dim alarm_data(48) As Byte
+		Dim read_para(4) As Byte
+		Dim wake_para(48) As Byte
+		Dim read_data(48) As Byte
 		
-		Dim write_data(100) As Byte
+		Dim write_para(100) As Byte
 		
 		
 		Command2.Enabled = False
@@ -25,33 +25,33 @@ Friend Class EPC_TAG_Loop_Read
 			exit_flag = 1
 		End If
 		
-		TAG_ID(0) = &H1
-		TAG_ID(1) = &H0
-		TAG_ID(2) = &H0
-		TAG_ID(3) = &H0
+		wake_para(0) = &H1
+		wake_para(1) = &H0
+		wake_para(2) = &H0
+		wake_para(3) = &H0
 		dev_no = 255
 		Do 
 			If exit_flag = 1 Then Exit Do
-			retn_int = EPC_Wake_TAG(dev_no, TAG_ID(0), alarm_data(0))
+			retn_int = EPC_Wake_TAG(dev_no, wake_para(0), read_data(0))
 			' Each step runs only if the previous one returned 0. An unchecked step leaves
 			' retn_int at 0, so later steps still run.
 			If retn_int = 0 Then
 				If access_enable.CheckState = System.Windows.Forms.CheckState.Checked Then retn_int = EPC_Access_Proc(dev_no)
 				If retn_int = 0 Then
 					
-					read_data(0) = &H3
-					read_data(1) = &H0
-					read_data(2) = &H0
-					read_data(3) = &H8
-					If read_enable.CheckState = System.Windows.Forms.CheckState.Checked Then retn_int = EPC_Read_TAG(dev_no, read_data(0), alarm_data(0))
+					read_para(0) = &H3
+					read_para(1) = &H0
+					read_para(2) = &H0
+					read_para(3) = &H8
+					If read_enable.CheckState = System.Windows.Forms.CheckState.Checked Then retn_int = EPC_Read_TAG(dev_no, read_para(0), read_data(0))
 					If retn_int = 0 Then
-						write_data(0) = &H3
-						write_data(1) = &H0
-						write_data(2) = &H0
-						write_data(3) = &H1
-						write_data(4) = &H55
-						write_data(5) = &H55
-						If write_enable.CheckState = System.Windows.Forms.CheckState.Checked Then retn_int = EPC_Write_TAG(dev_no, write_data(0))
+						write_para(0) = &H3
+						write_para(1) = &H0
+						write_para(2) = &H0
+						write_para(3) = &H1
+						write_para(4) = &H55
+						write_para(5) = &H55
+						If write_enable.CheckState = System.Windows.Forms.CheckState.Checked Then retn_int = EPC_Write_TAG(dev_no, write_para(0))
 						If retn_int = 0 Then
 							retn_int = EPC_Halt_TAG(dev_no)
 							retn_int = ALARM(dev_no, 7, 5, 5, 1)

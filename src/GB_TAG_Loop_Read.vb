@@ -9,10 +9,10 @@ Friend Class GB_TAG_Loop_Read
 	Dim exit_flag As Byte
 
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-		Dim dev_no, FWVersion As Integer
-		Dim byte5(4) As Byte
-		Dim byte49(48), tagtype(48) As Byte
-		Dim byte101(100) As Byte
+		Dim dev_no, retn_int As Integer
+		Dim read_para(4) As Byte
+		Dim wake_para(48), read_data(48) As Byte
+		Dim write_para(100) As Byte
 
 		Command2.Enabled = False
 		' A second click, handled during DoEvents, sets exit_flag to 1 and the loop stops on its
@@ -25,36 +25,36 @@ Friend Class GB_TAG_Loop_Read
 			exit_flag = 1
 		End If
 
-		byte49(0) = 0 : byte49(1) = 0 : byte49(2) = 0 : byte49(3) = 0
+		wake_para(0) = 0 : wake_para(1) = 0 : wake_para(2) = 0 : wake_para(3) = 0
 		dev_no = 255
 		While True
 			If exit_flag = 1 Then Exit While
-			FWVersion = GB_Wake_TAG(dev_no, byte49(0), tagtype(0))
-			If FWVersion <> 0 Then
+			retn_int = GB_Wake_TAG(dev_no, wake_para(0), read_data(0))
+			If retn_int <> 0 Then
 				GoTo Out1
 			End If
 			If access_enable.CheckState = 1 Then
 				' 用户区1的读密码与写密码校验
-				FWVersion = GB_Access_Proc(dev_no, 3, 0)
-				If FWVersion <> 0 Then GoTo Out1
-				FWVersion = GB_Access_Proc(dev_no, 3, 1)
-				If FWVersion <> 0 Then GoTo Out1
+				retn_int = GB_Access_Proc(dev_no, 3, 0)
+				If retn_int <> 0 Then GoTo Out1
+				retn_int = GB_Access_Proc(dev_no, 3, 1)
+				If retn_int <> 0 Then GoTo Out1
 			End If
-			byte5(0) = 3 : byte5(1) = 0 : byte5(2) = 4 : byte5(3) = 0 : byte5(4) = 8
+			read_para(0) = 3 : read_para(1) = 0 : read_para(2) = 4 : read_para(3) = 0 : read_para(4) = 8
 			If read_enable.CheckState = 1 Then
-				FWVersion = GB_Read_TAG(dev_no, byte5(0), tagtype(0))
+				retn_int = GB_Read_TAG(dev_no, read_para(0), read_data(0))
 			End If
-			If FWVersion <> 0 Then GoTo Out1
+			If retn_int <> 0 Then GoTo Out1
 
-			byte101(0) = 3 : byte101(1) = 0 : byte101(2) = 4 : byte101(3) = 0 : byte101(4) = 1 : byte101(5) = &H55 : byte101(6) = &H55
+			write_para(0) = 3 : write_para(1) = 0 : write_para(2) = 4 : write_para(3) = 0 : write_para(4) = 1 : write_para(5) = &H55 : write_para(6) = &H55
 			If write_enable.CheckState = 1 Then
-				FWVersion = GB_Write_TAG(dev_no, byte101(0))
+				retn_int = GB_Write_TAG(dev_no, write_para(0))
 			End If
-			If FWVersion <> 0 Then GoTo Out1
-			FWVersion = GB_Halt_TAG(dev_no)
-			FWVersion = ALARM(dev_no, 7, 5, 5, 1)
+			If retn_int <> 0 Then GoTo Out1
+			retn_int = GB_Halt_TAG(dev_no)
+			retn_int = ALARM(dev_no, 7, 5, 5, 1)
 Out1:
-			FWVersion = GB_Halt_TAG(dev_no)
+			retn_int = GB_Halt_TAG(dev_no)
 			System.Windows.Forms.Application.DoEvents()
 		End While
 
