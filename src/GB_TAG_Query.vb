@@ -23,58 +23,58 @@ Friend Class GB_TAG_Query
 	
 	Private Sub Query_Read_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Query_Read.Click
 		Dim dev_no As Integer
-		Dim i7 As Integer
-		Dim i5 As Integer
+		Dim ret As Integer
+		Dim k As Integer
 		Dim i As Integer
-		Dim id11 As String
+		Dim s As String
 		Dim buff(2560) As Byte
-		Dim idi1 As String
-		Dim outtag4 As Byte
+		Dim s1 As String
+		Dim tag_count As Byte
 		Dim out_num As Byte
 		Dim read_flag_i As Byte
-		Dim addr1 As Short
+		Dim tag_total As Short
 		Dim pst As Short
-		id11 = RFID08.pc_id.Text & "    "
+		s = RFID08.pc_id.Text & "    "
 		' The reader address is the first two hex characters of pc_id; the added spaces keep Mid
 		' working on shorter text.
-		dev_no = Val("&H" & Mid(id11, 1, 2))
+		dev_no = Val("&H" & Mid(s, 1, 2))
 		' The mode is the leading digit of the combo text: 0, 1 or 2.
 		read_flag_i = Mid(read_flag.Text, 1, 1)
-		i7 = GB_Read_Tag_List(dev_no, read_flag_i, CInt(read_len.Text), buff(0))
-		If i7 = 0 Then
-			outtag4 = buff(4)
+		ret = GB_Read_Tag_List(dev_no, read_flag_i, CInt(read_len.Text), buff(0))
+		If ret = 0 Then
+			tag_count = buff(4)
 			out_num = buff(5)
 			pst = 5
-			If outtag4 > 0 Then ' 得到标签数据
+			If tag_count > 0 Then ' 得到标签数据
 				Query_list.Items.Add(" ")
 				' Total tag count is big-endian in bytes 2 and 3, e.g. 01 2C gives 300.
-				addr1 = buff(2) * 256 + buff(3)
+				tag_total = buff(2) * 256 + buff(3)
 				Query_list.Items.Clear()
-				Query_list.Items.Add("共有标签数量=" & LTrim(Str(addr1)))
+				Query_list.Items.Add("共有标签数量=" & LTrim(Str(tag_total)))
 				Query_list.Items.Add("本次传送数量=" & LTrim(Str(buff(4))))
 				Query_list.Items.Add("")
 				Query_list.Items.Add("数据长度 + 安全字 + 编码区 ")
 				' Each record starts at byte 5 as one length byte, then that many data bytes, and
 				' pst walks across records in order.
-				For i5 = 0 To outtag4 - 1
+				For k = 0 To tag_count - 1
 					' Prefixing "00" and keeping the last two characters pads each byte to two hex
 					' digits, e.g. 10 becomes "0A".
-					idi1 = "00" & Hex(buff(pst))
-					id11 = Mid(idi1, Len(idi1) - 1, 2) & "  "
+					s1 = "00" & Hex(buff(pst))
+					s = Mid(s1, Len(s1) - 1, 2) & "  "
 					out_num = buff(pst)
 					pst = pst + 1
 					For i = 1 To out_num
-						idi1 = "00" & Hex(buff(pst))
-						id11 = id11 & " " & Mid(idi1, Len(idi1) - 1, 2)
+						s1 = "00" & Hex(buff(pst))
+						s = s & " " & Mid(s1, Len(s1) - 1, 2)
 						pst = pst + 1
 					Next 
-					Query_list.Items.Add(id11)
+					Query_list.Items.Add(s)
 				Next 
 			Else
 				Query_list.Items.Clear()
 				Query_list.Items.Add(" ")
-				addr1 = buff(2) * 256 + buff(3)
-				Query_list.Items.Add("共有标签数量=" & LTrim(Str(addr1)))
+				tag_total = buff(2) * 256 + buff(3)
+				Query_list.Items.Add("共有标签数量=" & LTrim(Str(tag_total)))
 				Query_list.Items.Add("本次传送数量=" & LTrim(Str(buff(4))))
 			End If
 			result.Text = " 读标签轮询数据成功！ "
@@ -84,14 +84,14 @@ Friend Class GB_TAG_Query
 	End Sub
 	
 	Private Sub Query_Start_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Query_Start.Click
-		Dim i7 As Object
-		Dim id11 As String
+		Dim ret As Integer
+		Dim s As String
 		Dim dev_no As Integer
 		
-		id11 = RFID08.pc_id.Text & "    "
-		dev_no = Val("&H" & Mid(id11, 1, 2))
-		i7 = GB_Query_ON(dev_no)
-		If i7 = 0 Then
+		s = RFID08.pc_id.Text & "    "
+		dev_no = Val("&H" & Mid(s, 1, 2))
+		ret = GB_Query_ON(dev_no)
+		If ret = 0 Then
 			result.Text = " 启动轮询成功！ "
 		Else
 			result.Text = " 启动轮询失败！ "

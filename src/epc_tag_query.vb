@@ -26,7 +26,7 @@ Friend Class EPC_TAG_Query
         Dim s As String
         Dim r_data(2560) As Byte
         Dim reads As Byte
-        Dim ii, jj, kk As Integer
+        Dim ret, jj, kk As Integer
 
         Query_list.Items.Clear()
         result.Text = ""
@@ -36,20 +36,20 @@ Friend Class EPC_TAG_Query
         dev_no = Val("&H" & Mid(s, 1, 2))
         ' The leading digit of the chosen entry is the read mode sent to the reader: 0, 1 or 2.
         Dim b_list As Byte = Mid(read_flag.Text, 1, 1)
-        ii = EPC_Read_Tag_List(dev_no, b_list, read_len.Text, r_data(0))
-        If ii = 0 Then
+        ret = EPC_Read_Tag_List(dev_no, b_list, read_len.Text, r_data(0))
+        If ret = 0 Then
             Dim n As Byte
             Dim m As Short
             Dim s1 As String
-            Dim passcd As Short
+            Dim tag_total As Short
             n = r_data(4)         '本系统每次读出的最多标签数
             m = 5
             If n > 0 Then
                 Query_list.Items.Add(" ")
 
                 ' Total tag count is big-endian across bytes 2 and 3, e.g. 0x01, 0x2C gives 300.
-                passcd = r_data(2) * 256 + r_data(3)
-                Query_list.Items.Add("共有标签数量=" & LTrim(Str(passcd)))
+                tag_total = r_data(2) * 256 + r_data(3)
+                Query_list.Items.Add("共有标签数量=" & LTrim(Str(tag_total)))
                 Query_list.Items.Add("本次传送数量=" & LTrim(Str(r_data(4))))
                 Query_list.Items.Add("")
 
@@ -72,8 +72,8 @@ Friend Class EPC_TAG_Query
                 Next kk
             Else
                 Query_list.Items.Add(" ")
-                passcd = r_data(2) * 256 + r_data(3)
-                Query_list.Items.Add("共有标签数量=" & LTrim(Str(passcd)))
+                tag_total = r_data(2) * 256 + r_data(3)
+                Query_list.Items.Add("共有标签数量=" & LTrim(Str(tag_total)))
                 Query_list.Items.Add("本次传送数量=" & LTrim(Str(r_data(4))))
             End If
             result.Text = " 读标签轮询数据成功！ "
@@ -85,12 +85,12 @@ Friend Class EPC_TAG_Query
     Private Sub Query_Start_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Query_Start.Click
         Dim dev_no As Integer
         Dim s As String
-        Dim ii As Integer
+        Dim ret As Integer
         s = RFID08.pc_id.Text & "    "
         dev_no = Val("&H" & Mid(s, 1, 2))
 
-        ii = EPC_Query_ON(dev_no)
-        If ii = 0 Then
+        ret = EPC_Query_ON(dev_no)
+        If ret = 0 Then
             result.Text = " 启动轮询成功！ "
         Else
             result.Text = " 启动轮询失败！ "
