@@ -14,8 +14,8 @@ Friend Class FM151M_Cipher_A
 	''' </summary>
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         Dim test_r As Integer
-        Dim leng As Object
-        Dim kkk As Short
+        Dim pos As Integer
+        Dim tail_len As Short
         Dim dev_no As Integer
         ' Every request uses tagcmd as (0) step, (1) direction, (2) mode, (3) cipher code, (4)
         ' payload byte count, (5 on) payload. In a reply, tagback(0) is the result byte count and
@@ -197,21 +197,21 @@ Friend Class FM151M_Cipher_A
         ' one past the last payload byte.
         k = 5
         n = Len(key_word.Text) / 2
-        leng = 1
+        pos = 1
         For i = 1 To n
-            temp_str = Mid(key_word.Text, leng, 2)
+            temp_str = Mid(key_word.Text, pos, 2)
             tagcmd(k) = Val("&h" & temp_str)
-            leng = leng + 2
+            pos = pos + 2
             k = k + 1
         Next i
 
         If CBC_MODE.Checked = True Then
-            leng = 1
+            pos = 1
             n = Len(Init_data.Text) / 2
             For i = 1 To n
-                temp_str = Mid(Init_data.Text, leng, 2)
+                temp_str = Mid(Init_data.Text, pos, 2)
                 tagcmd(k) = Val("&h" & temp_str)
-                leng = leng + 2
+                pos = pos + 2
                 k = k + 1
             Next i
         End If
@@ -260,20 +260,20 @@ Friend Class FM151M_Cipher_A
             word_len = 8
         End If
 
-        ' Data is sent in chunks of 240 bytes. For 500 bytes, k = 2 full chunks and kkk = 20 bytes
-        ' left over. Because 240 is a multiple of both 8 and 16, every chunk holds whole blocks.
+        ' Data is sent in chunks of 240 bytes. For 500 bytes, k = 2 full chunks and tail_len = 20
+        ' bytes left over. Because 240 is a multiple of both 8 and 16, every chunk holds whole blocks.
         ' Empty data sends no chunks and goes straight to release.
         n = Len(Input_Data.Text) / 2
-        kkk = n Mod 240
-        k = (n - kkk) / 240
-        leng = 1
+        tail_len = n Mod 240
+        k = (n - tail_len) / 240
+        pos = 1
         Result_Data.Text = ""
         For i = 1 To k
             tagcmd(4) = 240
             For j = 0 To 239
-                temp_str = Mid(Input_Data.Text, leng, 2)
+                temp_str = Mid(Input_Data.Text, pos, 2)
                 tagcmd(j + 5) = Val("&h" & temp_str)  '输入数据
-                leng = leng + 2
+                pos = pos + 2
             Next j
 
             test_r = FM151M_Cipher(dev_no, tagcmd(0), tagback(0))
@@ -297,12 +297,12 @@ Friend Class FM151M_Cipher_A
 
         ' The tail is smaller than 240 bytes and, after the data length check, is still a whole
         ' number of blocks.
-        If kkk <> 0 Then
-            tagcmd(4) = CByte(kkk)
-            For j = 0 To kkk - 1
-                temp_str = Mid(Input_Data.Text, leng, 2)
+        If tail_len <> 0 Then
+            tagcmd(4) = CByte(tail_len)
+            For j = 0 To tail_len - 1
+                temp_str = Mid(Input_Data.Text, pos, 2)
                 tagcmd(j + 5) = Val("&h" & temp_str)  '输入数据
-                leng = leng + 2
+                pos = pos + 2
             Next j
             test_r = FM151M_Cipher(dev_no, tagcmd(0), tagback(0))
             If test_r <> 0 Then

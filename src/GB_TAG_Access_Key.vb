@@ -13,7 +13,7 @@ Friend Class GB_TAG_Access_Key
 		Dim pc_id_text As String
 		Dim dev_no As Integer
 		Dim bank As Byte
-		Dim ID_access_pwd As Byte
+		Dim pwd_type As Byte
 		
 		
 		' The four spaces make sure Mid below always gets two characters, even when pc_id holds
@@ -71,16 +71,16 @@ Friend Class GB_TAG_Access_Key
 		' The value is 0 or 1 whatever the captions read. For TID, code and safe areas the same
 		' two buttons are relabelled as kill and lock passwords.
 		If Read_Pwd.Checked = True Then
-			ID_access_pwd = 0
+			pwd_type = 0
 		ElseIf Write_Pwd.Checked = True Then 
-			ID_access_pwd = 1
+			pwd_type = 1
 		Else
-			ID_access_pwd = 0
+			pwd_type = 0
 		End If
 		
 		' The parentheses pass copies, so the call cannot change these locals even through ByRef
 		' parameters. A return of 0 means success, and any other value means failure.
-		ret = GB_Access_Proc((dev_no), (bank), (ID_access_pwd))
+		ret = GB_Access_Proc((dev_no), (bank), (pwd_type))
 		If ret = 0 Then
 			Result.Text = " 密码校验成功！ "
 		Else

@@ -10,7 +10,7 @@ Friend Class GB_TAG_Set_Key
 		Dim dev_no, result_num As Integer
 		Dim i As Integer
 		Dim pc_id_text As String
-		Dim kl As Byte
+		Dim pwd_flag As Byte
 		Dim mBank_Set As Byte
 		' Each array has elements 0 to 4, but only 0 to 3 are filled.
 		Dim AccessPassword(4), KillPassword(4) As Byte
@@ -21,9 +21,9 @@ Friend Class GB_TAG_Set_Key
 		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		' 0 sends the password only; 1 also stores it in the reader.
 		If Password_FLAG.CheckState = System.Windows.Forms.CheckState.Unchecked Then
-			kl = 0 'Volt_YES
+			pwd_flag = 0 'Volt_YES
 		Else
-			kl = 1 'Volt_SAVE
+			pwd_flag = 1 'Volt_SAVE
 		End If
 		' Area codes: TID 0, code area 1, safe area 2, user area N sends N + 2 (user 1 is 3, user
 		' 16 is 18).
@@ -82,7 +82,7 @@ Friend Class GB_TAG_Set_Key
 		Next i
 
 		' Zero means success; any other return is reported as failure.
-		result_num = GB_Set_Pwd(dev_no, kl, mBank_Set, AccessPassword(0), KillPassword(0)) '设置密码
+		result_num = GB_Set_Pwd(dev_no, pwd_flag, mBank_Set, AccessPassword(0), KillPassword(0)) '设置密码
 		If result_num = 0 Then
 			Result_a.Text = " 密码设置成功！ "
 		Else

@@ -4,13 +4,13 @@ Friend Class GB_TAG_Wake
     Inherits System.Windows.Forms.Form
 	'唤醒标签
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-		Dim CallType As Integer
+		Dim ret As Integer
 		Dim cc As Byte
 		Dim dev_no As Integer
 		Dim wr_data(48) As Byte
 		Dim rd_data(48) As Byte
 		Dim rd_data_len As Byte
-		Dim wdatatlis As String
+		Dim id_str As String
 		Dim pc_id_text As String
 		
 		pc_id_text = RFID08.pc_id.Text & "    "
@@ -102,12 +102,12 @@ Friend Class GB_TAG_Wake
 
         ' Layout: area code, address high, address low, bit length, then the mask bytes. A return
         ' of 0 means success.
-        CallType = GB_Wake_TAG(dev_no, wr_data(0), rd_data(0))
-        If CallType = 0 Then
+        ret = GB_Wake_TAG(dev_no, wr_data(0), rd_data(0))
+        If ret = 0 Then
 
             result.Text = " 唤醒标签成功！ "
 
-            wdatatlis = ""
+            id_str = ""
             ' rd_data(0) holds the count of the reply bytes that follow it.
             rd_data_len = rd_data(0)
             For cc = 1 To rd_data_len
@@ -115,12 +115,12 @@ Friend Class GB_TAG_Wake
                 bytText = Mid("00" & Hex(rd_data(cc)), Len("00" & Hex(rd_data(cc))) - 1, 2)
 
                 If cc = 1 Then
-                    wdatatlis = bytText + "  "
+                    id_str = bytText + "  "
                 Else
-                    wdatatlis = wdatatlis + " " + bytText
+                    id_str = id_str + " " + bytText
                 End If
             Next cc
-            result.Text = " 唤醒标签成功, 编码区= " & wdatatlis
+            result.Text = " 唤醒标签成功, 编码区= " & id_str
         Else
             result.Text = " 唤醒标签失败！"
         End If

@@ -7,7 +7,7 @@ Friend Class GJB_TAG_Lock
         Dim C As Byte
         Dim dev_no As Integer
         Dim data_in(6) As Byte
-        Dim data1, data2 As Byte
+        Dim bank, action As Byte
 
         Dim pc_id_text As String
         ' Padding keeps Mid returning two characters for short text; only the first two are read
@@ -21,31 +21,31 @@ Friend Class GJB_TAG_Lock
         ' Area code in byte 0 (TID 0 to user 3); with none checked it falls back to user, as Load
         ' sets.
         If (M_Tid.Checked = True) Then
-            data1 = 0
+            bank = 0
         ElseIf (M_Code.Checked = True) Then
-            data1 = 1
+            bank = 1
         ElseIf (M_Safe.Checked = True) Then
-            data1 = 2
+            bank = 2
         ElseIf (M_User.Checked = True) Then
-            data1 = 3
+            bank = 3
         Else
-            data1 = 3
+            bank = 3
         End If
-        data_in(0) = data1
+        data_in(0) = bank
 
         ' Permission code in byte 1, 0 to 3; with none checked it falls back to 0, as Load sets.
         If (Action_0.Checked = True) Then
-            data2 = 0
+            action = 0
         ElseIf (Action_1.Checked = True) Then
-            data2 = 1
+            action = 1
         ElseIf (Action_2.Checked = True) Then
-            data2 = 2
+            action = 2
         ElseIf (Action_3.Checked = True) Then
-            data2 = 3
+            action = 3
         Else
-            data2 = 0
+            action = 0
         End If
-        data_in(1) = data2
+        data_in(1) = action
 
         result1 = GJB_Lock_TAG(dev_no, data_in(0))
         If result1 = &H0s Then

@@ -7,9 +7,9 @@ Friend Class GJB_TAG_Write_Erase
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		
 		Dim dev_no As Integer
-		Dim tmp_ret As Integer
-        Dim tmp As Integer
-        Dim arr_Write_par(6) As Byte
+		Dim ret As Integer
+        Dim bank As Integer
+        Dim erase_para(6) As Byte
         Dim tmp_x As String
 
         Dim pc_id_text As String
@@ -22,46 +22,46 @@ Friend Class GJB_TAG_Write_Erase
 		' Area codes are 0 for TID, 1 for code, 2 for safe and 3 for user; 3 is also used when no
 		' button is checked.
 		If M_Tid.Checked Then
-			tmp = 0
+			bank = 0
 		ElseIf M_Code.Checked Then 
-			tmp = 1
+			bank = 1
 		ElseIf M_Safe.Checked Then 
-			tmp = 2
+			bank = 2
 		Else
-			tmp = 3
+			bank = 3
 		End If
-		arr_Write_par(0) = tmp
+		erase_para(0) = bank
 
         tmp_x = Erase_address.Text
         ' Left-pads with "0000" and takes the third and fourth characters from the end as the high
         ' byte; "12F" becomes "000012F", giving "01".
         tmp_x = Mid("0000" & tmp_x, Len("0000" & tmp_x) - 3, 2)
-        arr_Write_par(1) = Val("&h" & tmp_x)
+        erase_para(1) = Val("&h" & tmp_x)
 
         tmp_x = Erase_address.Text
         ' The last two characters are the low byte; "000012F" gives "2F".
         tmp_x = Mid("0000" & tmp_x, Len("0000" & tmp_x) - 1, 2)
-        arr_Write_par(2) = Val("&h" & tmp_x)
+        erase_para(2) = Val("&h" & tmp_x)
 
         tmp_x = Erase_Len.Text
         tmp_x = Mid("0000" & tmp_x, Len("0000" & tmp_x) - 3, 2)
-        arr_Write_par(3) = Val("&h" & tmp_x)
+        erase_para(3) = Val("&h" & tmp_x)
 
         tmp_x = Erase_Len.Text
         tmp_x = Mid("0000" & tmp_x, Len("0000" & tmp_x) - 1, 2)
-        arr_Write_par(4) = Val("&h" & tmp_x)
+        erase_para(4) = Val("&h" & tmp_x)
 
-        tmp_ret = GJB_Erase_TAG(dev_no, arr_Write_par(0))
+        ret = GJB_Erase_TAG(dev_no, erase_para(0))
 		
 		
 		' A return of 0 means success and 1 means failure; any other value also shows
-		' arr_Write_par(0) in hex as the error code.
-		If (tmp_ret = 0) Then
+		' erase_para(0) in hex as the error code.
+		If (ret = 0) Then
 			Erase_result.Items.Add((" 块擦除标签数据成功！ "))
-		ElseIf (tmp_ret = 1) Then 
+		ElseIf (ret = 1) Then 
 			Erase_result.Items.Add((" 块擦除标签数据失败！"))
 		Else
-			Erase_result.Items.Add((" 块擦除标签数据失败！ 错误代码=" & Hex(arr_Write_par(0))))
+			Erase_result.Items.Add((" 块擦除标签数据失败！ 错误代码=" & Hex(erase_para(0))))
 		End If
 		
 	End Sub

@@ -981,7 +981,7 @@ Partial Friend Class RFID08
         Me.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
 
-    Private Sub Set_BaudRate_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TCP_Link.Click
+    Private Sub TCP_Link_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TCP_Link.Click
         y_tcp_connect.Show()
         Me.Cursor = System.Windows.Forms.Cursors.Default
     End Sub

@@ -60,7 +60,7 @@ Friend Class set_CH_Active_a
     Private Sub Write_a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Write_a.Click
         Dim status As Integer
         Dim CH_Active(9) As Byte
-        Dim CH_Data As String
+        Dim hex_pair As String
         Dim pc_id_text As String
         Dim dev_no As Integer, t As Byte
         pc_id_text = RFID08.pc_id.Text + "    "
@@ -72,8 +72,8 @@ Friend Class set_CH_Active_a
         Do Until t > 7
             ' Appending sixteen F's pads short input, so any missing bytes become FF; "0F" yields
             ' 0F followed by seven FF bytes.
-            CH_Data = Mid(Trim(Me.CH_Data.Text + "FFFFFFFFFFFFFFFF"), t * 2 + 1, 2)
-            CH_Active(t + 1) = Val("&h" + CH_Data)
+            hex_pair = Mid(Trim(Me.CH_Data.Text + "FFFFFFFFFFFFFFFF"), t * 2 + 1, 2)
+            CH_Active(t + 1) = Val("&h" + hex_pair)
             t = t + 1
         Loop
         status = Set_CH_Active(dev_no, CH_Active(0))

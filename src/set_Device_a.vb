@@ -46,9 +46,9 @@ Friend Class set_Device_a
         Else
             portNo = 0
         End If
-        Dim BateRate As Integer
+        Dim baud1 As Integer
         ' CInt raises an error on non-numeric text, and nothing in this routine handles it.
-        BateRate = CInt(BaudRate.Text)
+        baud1 = CInt(BaudRate.Text)
 
         pc_id.Text = pc_id.Text + "    "
         Dim dev_no As Integer
@@ -57,7 +57,7 @@ Friend Class set_Device_a
         ' characters are ever read.
         dev_no = Val("&H" & Mid(pc_id.Text, 1, 2))
         List1.Items.Clear()
-        status = LinkCom(dev_no, portNo, BateRate)
+        status = LinkCom(dev_no, portNo, baud1)
         ' The command buttons are enabled only when LinkCom returns 0.
         If status = 0 Then
             Set_BaudRate_A.Enabled = True
@@ -301,7 +301,7 @@ hand:
 
     End Sub
 
-    Private Sub WIZAP_Click()
+    Private Sub Unlink_Click()
         status = UnLinkCom()
         If status = 0 Then
             List1.Items.Clear()

@@ -13,8 +13,8 @@ Public Class yset_ip_address
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim buf As Byte()
-        ReDim buf(4)
+        Dim gate_bits As Byte()
+        ReDim gate_bits(4)
         Dim mask_bits As Byte()
         ReDim mask_bits(4)
         Dim phy_bits As Byte()
@@ -35,7 +35,7 @@ Public Class yset_ip_address
 
 
         Dim ch1, ch2 As Byte
-        Dim string_result(20) As Byte
+        Dim address_param(20) As Byte
         Dim Tmp_string, Result_string As String
 
         Dim pc_id_text As String
@@ -45,18 +45,18 @@ Public Class yset_ip_address
         ' padding spaces make sure Mid always gets two characters.
         dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 
-        ' The call fills string_result from index 0 in this layout: bytes 0-3 gateway, 4-7 mask,
+        ' The call fills address_param from index 0 in this layout: bytes 0-3 gateway, 4-7 mask,
         ' 8-13 physical address, 14-17 IP, 18-19 port. The array has 21 elements.
-        k = Get_IP_Address(dev_no, string_result(0))
+        k = Get_IP_Address(dev_no, address_param(0))
 
         ' A return of 0 means success. Any other value leaves every field unchanged.
         If k = 0 Then '读取成功
             For i = 0 To 3 Step 1
-                buf(i) = string_result(i)
+                gate_bits(i) = address_param(i)
             Next
             OffPos = 4
 
-            Tmp_string = Trim(Str(buf(0)))
+            Tmp_string = Trim(Str(gate_bits(0)))
             ' Str puts a leading space before positive numbers, and Trim removes it. The value is
             ' then zero-padded and the last three characters are kept so it fills one ### group,
             ' e.g. 7 -> "0000007" -> "007".
@@ -64,7 +64,7 @@ Public Class yset_ip_address
             Result_string = Tmp_string
 
             For ff = 1 To 3 Step 1
-                Tmp_string = Trim(Str(buf(ff)))
+                Tmp_string = Trim(Str(gate_bits(ff)))
                 Tmp_string = Mid("000000" & Tmp_string, Len("000000" & Tmp_string) - 2, 3)
                 Result_string = Result_string + "." + Tmp_string
             Next
@@ -74,7 +74,7 @@ Public Class yset_ip_address
             '读Mask
             '--------------------------------------------
             For i = 0 To 3 Step 1
-                mask_bits(i) = string_result(i + OffPos)
+                mask_bits(i) = address_param(i + OffPos)
             Next
             OffPos = OffPos + 4
 
@@ -95,7 +95,7 @@ Public Class yset_ip_address
             '读端机物理地址
             '--------------------------------------------
             For i = 0 To 5 Step 1
-                phy_bits(i) = string_result(i + OffPos)
+                phy_bits(i) = address_param(i + OffPos)
             Next
             OffPos = OffPos + 6
 
@@ -115,7 +115,7 @@ Public Class yset_ip_address
             '读IP地址
             '--------------------------------------------
             For i = 0 To 3 Step 1
-                ip_bits(i) = string_result(i + OffPos)
+                ip_bits(i) = address_param(i + OffPos)
             Next
             OffPos = OffPos + 4
 
@@ -135,7 +135,7 @@ Public Class yset_ip_address
             '读端口号
             '--------------------------------------------
             For i = 0 To 1 Step 1
-                port_bits(i) = string_result(i + OffPos)
+                port_bits(i) = address_param(i + OffPos)
             Next
             ' The port is stored high byte first, e.g. bytes 1F 90 -> 31*256+144 = 8080.
             j = port_bits(0) * &H100 + port_bits(1)
@@ -148,8 +148,8 @@ Public Class yset_ip_address
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim buf As Byte()
-        ReDim buf(4)
+        Dim gate_bits As Byte()
+        ReDim gate_bits(4)
         Dim mask_bits As Byte()
         ReDim mask_bits(4)
         Dim phy_bits As Byte()
@@ -168,7 +168,7 @@ Public Class yset_ip_address
 
 
         Dim ch1, ch2 As Byte
-        Dim string_result(20) As Byte
+        Dim address_param(20) As Byte
         Dim ff2 As Byte
         Dim dev_no As Long
 
@@ -188,7 +188,7 @@ Public Class yset_ip_address
 
 
         For i = 0 To 3 Step 1
-            buf(i) = s_result(i) And &HFF
+            gate_bits(i) = s_result(i) And &HFF
         Next i
 
         buf_string = Split(mask_address.Text, ".")
@@ -239,35 +239,35 @@ Public Class yset_ip_address
         ' The buffer is packed at offsets 0, 4, 8, 14 and 18. This must match the layout read in
         ' Button1_Click.
         For ff2 = 0 To 3 Step 1
-            string_result(ff2 + OffPos) = buf(ff2)
+            address_param(ff2 + OffPos) = gate_bits(ff2)
         Next
 
         OffPos = OffPos + 4
 
         For ff2 = 0 To 3 Step 1
-            string_result(ff2 + OffPos) = mask_bits(ff2)
+            address_param(ff2 + OffPos) = mask_bits(ff2)
         Next
 
         OffPos = OffPos + 4
 
         For ff2 = 0 To 5 Step 1
-            string_result(ff2 + OffPos) = phy_bits(ff2)
+            address_param(ff2 + OffPos) = phy_bits(ff2)
         Next
 
         OffPos = OffPos + 6
 
         For ff2 = 0 To 3 Step 1
-            string_result(ff2 + OffPos) = ip_bits(ff2)
+            address_param(ff2 + OffPos) = ip_bits(ff2)
         Next
 
         OffPos = OffPos + 4
 
         For ff2 = 0 To 1 Step 1
-            string_result(ff2 + OffPos) = port_bits(ff2)
+            address_param(ff2 + OffPos) = port_bits(ff2)
         Next
 
         ' A return of 0 means the reader accepted the settings.
-        k2 = Set_IP_Address(dev_no, string_result(0))
+        k2 = Set_IP_Address(dev_no, address_param(0))
         If k2 = 0 Then
             Me.result.Text = " 设置读写器IP地址参数成功！ "
             '--------------------------------------------
