@@ -10,7 +10,7 @@ Friend Class EPC_TAG_Lock
 		pc_id_text = RFID08.pc_id.Text & "    "
 		' The first two characters of pc_id are read as a hex number, so "0C..." gives
 		' dev_no = 12; empty text gives 0.
-		dev_no = CInt(Val("&H" & Mid(pc_id_text, 1, 2)))
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 
 		' Mem(0) to Mem(4) hold the kill, access, EPC, TID and user areas in that order, and
 		' EPC_Lock_TAG is handed Mem(0), so that order must not change.
@@ -22,21 +22,20 @@ Friend Class EPC_TAG_Lock
         '读/写保护
 		If Kill_Write_Flag.CheckState = CheckState.Checked Then
 			' Each area byte uses four bits: &H8 and &H4 for the two flag boxes, &H2 and &H1 for
-			' the two protect/lock boxes. With all four ticked the byte is &HF, which stays within
-			' Byte range after the Short OR.
-			Mem(0) = Mem(0) Or CShort(&H8)
+			' the two protect/lock boxes. With all four ticked the byte is &HF.
+			Mem(0) = Mem(0) Or &H8
 		End If
         '永久锁定
 		If Kill_Pera_Flag.CheckState = CheckState.Checked Then
-			Mem(0) = Mem(0) Or CShort(&H4)
+			Mem(0) = Mem(0) Or &H4
 		End If
         '读/写保护
 		If Kill_Write_Pwd.CheckState = CheckState.Checked Then
-			Mem(0) = Mem(0) Or CShort(&H2)
+			Mem(0) = Mem(0) Or &H2
 		End If
         '永久锁定
 		If Kill_Pera_Pwd.CheckState = CheckState.Checked Then
-			Mem(0) = Mem(0) Or CShort(&H1)
+			Mem(0) = Mem(0) Or &H1
 		End If
         'Reserved_Pwd
 
@@ -44,19 +43,19 @@ Friend Class EPC_TAG_Lock
         '访问口令区
         '读/写保护
 		If Access_Write_Flag.CheckState = CheckState.Checked Then
-			Mem(1) = Mem(1) Or CShort(&H8)
+			Mem(1) = Mem(1) Or &H8
 		End If
         '永久锁定
 		If Access_Pera_Flag.CheckState = CheckState.Checked Then
-			Mem(1) = Mem(1) Or CShort(&H4)
+			Mem(1) = Mem(1) Or &H4
 		End If
         '读/写保护
 		If Access_Write_Pwd.CheckState = CheckState.Checked Then
-			Mem(1) = Mem(1) Or CShort(&H2)
+			Mem(1) = Mem(1) Or &H2
 		End If
         '永久锁定
 		If Access_Pera_Pwd.CheckState = CheckState.Checked Then
-			Mem(1) = Mem(1) Or CShort(&H1)
+			Mem(1) = Mem(1) Or &H1
 		End If
         'Access_Pwd
 
@@ -64,19 +63,19 @@ Friend Class EPC_TAG_Lock
         'EPC区
         '读/写保护
 		If EPC_Write_Flag.CheckState = CheckState.Checked Then
-			Mem(2) = Mem(2) Or CShort(&H8)
+			Mem(2) = Mem(2) Or &H8
 		End If
         '永久锁定
 		If EPC_Pera_Flag.CheckState = CheckState.Checked Then
-			Mem(2) = Mem(2) Or CShort(&H4)
+			Mem(2) = Mem(2) Or &H4
 		End If
         '读/写保护
 		If EPC_Write_Pwd.CheckState = CheckState.Checked Then
-			Mem(2) = Mem(2) Or CShort(&H2)
+			Mem(2) = Mem(2) Or &H2
 		End If
         '永久锁定
 		If EPC_Pera_Pwd.CheckState = CheckState.Checked Then
-			Mem(2) = Mem(2) Or CShort(&H1)
+			Mem(2) = Mem(2) Or &H1
 		End If
         'EPCMem
 
@@ -84,19 +83,19 @@ Friend Class EPC_TAG_Lock
         'TID区
         '读/写保护
 		If TID_Write_Flag.CheckState = CheckState.Checked Then
-			Mem(3) = Mem(3) Or CShort(&H8)
+			Mem(3) = Mem(3) Or &H8
 		End If
         '永久锁定
 		If TID_Pera_Flag.CheckState = CheckState.Checked Then
-			Mem(3) = Mem(3) Or CShort(&H4)
+			Mem(3) = Mem(3) Or &H4
 		End If
         '读/写保护
 		If TID_Write_Pwd.CheckState = CheckState.Checked Then
-			Mem(3) = Mem(3) Or CShort(&H2)
+			Mem(3) = Mem(3) Or &H2
 		End If
         '永久锁定
 		If TID_Pera_Pwd.CheckState = CheckState.Checked Then
-			Mem(3) = Mem(3) Or CShort(&H1)
+			Mem(3) = Mem(3) Or &H1
 		End If
         'TID
 
@@ -104,19 +103,19 @@ Friend Class EPC_TAG_Lock
         '用户区
         '读/写保护
 		If User_Write_Flag.CheckState = CheckState.Checked Then
-			Mem(4) = Mem(4) Or CShort(&H8)
+			Mem(4) = Mem(4) Or &H8
 		End If
         '永久锁定
 		If User_Pera_Flag.CheckState = CheckState.Checked Then
-			Mem(4) = Mem(4) Or CShort(&H4)
+			Mem(4) = Mem(4) Or &H4
 		End If
         '读/写保护
 		If User_Write_Pwd.CheckState = CheckState.Checked Then
-			Mem(4) = Mem(4) Or CShort(&H2)
+			Mem(4) = Mem(4) Or &H2
 		End If
         '永久锁定
 		If User_Pera_Pwd.CheckState = CheckState.Checked Then
-			Mem(4) = Mem(4) Or CShort(&H1)
+			Mem(4) = Mem(4) Or &H1
 		End If
         'USER
 

@@ -218,7 +218,7 @@ Friend Class FM151M_Cipher_A
 
         ' The count covers the key plus the IV. For example, TDES with a 24-byte key in CBC mode
         ' gives 24 + 8 = 32.
-        tagcmd(4) = CByte(k - 5)  '密钥长度
+        tagcmd(4) = k - 5  '密钥长度
         test_r = FM151M_Cipher(dev_no, tagcmd(0), tagback(0))
         If test_r <> 0 Then
             result_a.Text = " Cipher 初始化失败！"
@@ -298,7 +298,7 @@ Friend Class FM151M_Cipher_A
         ' The tail is smaller than 240 bytes and, after the data length check, is still a whole
         ' number of blocks.
         If tail_len <> 0 Then
-            tagcmd(4) = CByte(tail_len)
+            tagcmd(4) = tail_len
             For j = 0 To tail_len - 1
                 temp_str = Mid(Input_Data.Text, pos, 2)
                 tagcmd(j + 5) = Val("&h" & temp_str)  '输入数据
@@ -361,7 +361,6 @@ Friend Class FM151M_Cipher_A
             Exit Sub
         End If
         result_a.Text = " Cipher 释放成功！ "
-        temp_str1 = ""
         Exit Sub
 err_:
         result_a.Text = " Cipher 计算失败！"

@@ -78,9 +78,8 @@ Friend Class GB_TAG_Access_Key
 			pwd_type = 0
 		End If
 		
-		' The parentheses pass copies, so the call cannot change these locals even through ByRef
-		' parameters. A return of 0 means success, and any other value means failure.
-		ret = GB_Access_Proc((dev_no), (bank), (pwd_type))
+		' A return of 0 means success, and any other value means failure.
+		ret = GB_Access_Proc(dev_no, bank, pwd_type)
 		If ret = 0 Then
 			Result.Text = " 密码校验成功！ "
 		Else

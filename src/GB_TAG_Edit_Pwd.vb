@@ -8,16 +8,14 @@ Partial Friend Class GB_TAG_Edit_Pwd
 		Dim dev_no As Integer
 		Dim buffer(100) As Byte
 		Dim temp_str As String
-		Dim rufidatatest(4) As Byte
-		Dim previous_data(4) As Byte
 		Dim pc_id_text As String
 
 		' The trailing spaces make sure Mid has characters to take even when pc_id is empty. Val
 		' then yields 0 instead of failing.
-		pc_id_text = (RFID08.pc_id.Text) & "    "
+		pc_id_text = RFID08.pc_id.Text & "    "
 
 		' dev_no is the first two characters of pc_id read as hex. For example, "30..." gives 48.
-		dev_no = CInt(Val("&H" & Mid(pc_id_text, 1, 2)))
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 
 
 		' Area index: 0 is the info area, 1 the code area, 2 the security area, and 3 to 18 are
@@ -66,36 +64,36 @@ Partial Friend Class GB_TAG_Edit_Pwd
 
 		buffer(0) = i
 
-		temp_str = CStr(Read_Pwd.Text)
+		temp_str = Read_Pwd.Text
 		' Left-pads to at least eight digits, then takes two digits from the right end, so short
 		' entries are right-aligned. "1A2B3C4D" becomes "000000001A2B3C4D" (16 chars), and the
 		' four steps take "1A", "2B", "3C" and "4D". "ABC" gives bytes 00 00 0A BC. Empty text
 		' gives all zeros.
 		temp_str = Mid("00000000" & temp_str, Len("00000000" & temp_str) - 7, 2)
 		' Two hex digits always fit a byte, 0 to 255.
-		buffer(1) = CInt(Val("&h" & temp_str))
-		temp_str = CStr(Read_Pwd.Text)
+		buffer(1) = Val("&h" & temp_str)
+		temp_str = Read_Pwd.Text
 		temp_str = Mid("00000000" & temp_str, Len("00000000" & temp_str) - 5, 2)
-		buffer(2) = CInt(Val("&h" & temp_str))
-		temp_str = CStr(Read_Pwd.Text)
+		buffer(2) = Val("&h" & temp_str)
+		temp_str = Read_Pwd.Text
 		temp_str = Mid("00000000" & temp_str, Len("00000000" & temp_str) - 3, 2)
-		buffer(3) = CInt(Val("&h" & temp_str))
-		temp_str = CStr(Read_Pwd.Text)
+		buffer(3) = Val("&h" & temp_str)
+		temp_str = Read_Pwd.Text
 		temp_str = Mid("00000000" & temp_str, Len("00000000" & temp_str) - 1, 2)
-		buffer(4) = CInt(Val("&h" & temp_str))
+		buffer(4) = Val("&h" & temp_str)
 
-		temp_str = CStr(Write_Pwd.Text)
+		temp_str = Write_Pwd.Text
 		temp_str = Mid("00000000" & temp_str, Len("00000000" & temp_str) - 7, 2)
-		buffer(5) = CInt(Val("&h" & temp_str))
-		temp_str = CStr(Write_Pwd.Text)
+		buffer(5) = Val("&h" & temp_str)
+		temp_str = Write_Pwd.Text
 		temp_str = Mid("00000000" & temp_str, Len("00000000" & temp_str) - 5, 2)
-		buffer(6) = CInt(Val("&h" & temp_str))
-		temp_str = CStr(Write_Pwd.Text)
+		buffer(6) = Val("&h" & temp_str)
+		temp_str = Write_Pwd.Text
 		temp_str = Mid("00000000" & temp_str, Len("00000000" & temp_str) - 3, 2)
-		buffer(7) = CInt(Val("&h" & temp_str))
-		temp_str = CStr(Write_Pwd.Text)
+		buffer(7) = Val("&h" & temp_str)
+		temp_str = Write_Pwd.Text
 		temp_str = Mid("00000000" & temp_str, Len("00000000" & temp_str) - 1, 2)
-		buffer(8) = CInt(Val("&h" & temp_str))
+		buffer(8) = Val("&h" & temp_str)
 
 		' buffer(0) holds the area index, buffer(1..4) the first password and buffer(5..8) the
 		' second, each most significant byte first.
@@ -103,13 +101,13 @@ Partial Friend Class GB_TAG_Edit_Pwd
 
 		' 0 means success. 1 is a failure with no detail. Any other value also shows a code.
 		If errorcode = 0 Then
-			result.Items.Add((" 写标签数据成功！ "))
+			result.Items.Add(" 写标签数据成功！ ")
 		Else
 			If errorcode = 1 Then
-				result.Items.Add((" 写标签数据失败！"))
+				result.Items.Add(" 写标签数据失败！")
 			Else
 				' This message reports buffer(0) read after the call, not errorcode.
-				result.Items.Add((" 写标签数据失败！ 错误代码=" & CStr(Hex(buffer(0)))))
+				result.Items.Add(" 写标签数据失败！ 错误代码=" & Hex(buffer(0)))
 			End If
 		End If
 	End Sub

@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
 Friend Class GB_TAG_FD_APP
 	Inherits System.Windows.Forms.Form
 	
@@ -143,7 +142,6 @@ Friend Class GB_TAG_FD_APP
 	End Sub
 	
 	Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command6.Click
-		Dim i As Integer
 		Dim ret As Integer
 		Dim pc_id_text As String
 		Dim dev_no As Integer

@@ -1,13 +1,11 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
 Friend Class GB_TAG_Lock
     Inherits System.Windows.Forms.Form
 
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         Dim pc_id_text As String
         Dim dev_no As Integer
-        Dim flength As Byte
         Dim err As Integer
         Dim i As Byte
         Dim buffer(6) As Byte
@@ -30,45 +28,45 @@ Friend Class GB_TAG_Lock
 
         '' 锁定信息
         If M_Tid.Checked = True Then
-            p_mode = &H0S
+            p_mode = &H0
         ElseIf M_Code.Checked = True Then
-            p_mode = &H1S
+            p_mode = &H1
         ElseIf M_Safe.Checked = True Then
-            p_mode = &H2S
+            p_mode = &H2
         ElseIf M_User1.Checked = True Then
-            p_mode = &H3S
+            p_mode = &H3
         ElseIf M_User2.Checked = True Then
-            p_mode = &H4S
+            p_mode = &H4
         ElseIf M_User3.Checked = True Then
-            p_mode = &H5S
+            p_mode = &H5
         ElseIf M_User4.Checked = True Then
-            p_mode = &H6S
+            p_mode = &H6
         ElseIf M_User5.Checked = True Then
-            p_mode = &H7S
+            p_mode = &H7
         ElseIf M_User6.Checked = True Then
-            p_mode = &H8S
+            p_mode = &H8
         ElseIf M_User7.Checked = True Then
-            p_mode = &H9S
+            p_mode = &H9
         ElseIf M_User8.Checked = True Then
-            p_mode = &HAS
+            p_mode = &HA
         ElseIf M_User9.Checked = True Then
-            p_mode = &HBS
+            p_mode = &HB
         ElseIf M_User10.Checked = True Then
-            p_mode = &HCS
+            p_mode = &HC
         ElseIf M_User11.Checked = True Then
-            p_mode = &HDS
+            p_mode = &HD
         ElseIf M_User12.Checked = True Then
-            p_mode = &HES
+            p_mode = &HE
         ElseIf M_User13.Checked = True Then
-            p_mode = &HFS
+            p_mode = &HF
         ElseIf M_User14.Checked = True Then
-            p_mode = &H10S
+            p_mode = &H10
         ElseIf M_User15.Checked = True Then
-            p_mode = &H11S
+            p_mode = &H11
         ElseIf M_User16.Checked = True Then
-            p_mode = &H12S
+            p_mode = &H12
         Else
-            p_mode = &H0S
+            p_mode = &H0
         End If
         ' Parameter block layout: byte 0 is the memory area, byte 1 the configuration mode, byte 2
         ' the lock action.
@@ -78,11 +76,11 @@ Friend Class GB_TAG_Lock
         If Configure_0.Checked = True Then
             ' 0 configures memory attributes and 1 configures security mode. If neither is
             ' checked, the value falls back to 0.
-            p_config = &H0S
+            p_config = &H0
         ElseIf Configure_1.Checked = True Then
-            p_config = &H1S
+            p_config = &H1
         Else
-            p_config = &H0S
+            p_config = &H0
         End If
         buffer(1) = p_config
 
@@ -90,15 +88,15 @@ Friend Class GB_TAG_Lock
         If Action_0.Checked = True Then
             ' The action is always 0 to 3 whatever the labels read. Only the meaning shown on the
             ' buttons changes with the area.
-            p_action = &H0S
+            p_action = &H0
         ElseIf Action_1.Checked = True Then
-            p_action = &H1S
+            p_action = &H1
         ElseIf Action_2.Checked = True Then
-            p_action = &H2S
+            p_action = &H2
         ElseIf Action_3.Checked = True Then
-            p_action = &H3S
+            p_action = &H3
         Else
-            p_action = &H0S
+            p_action = &H0
         End If
         buffer(2) = p_action
 

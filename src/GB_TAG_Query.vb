@@ -13,7 +13,7 @@ Friend Class GB_TAG_Query
 		read_flag.Items.Add("1--重  读")
 		read_flag.Items.Add("2--继续读")
 		read_flag.Text = "0--从头读"
-		read_len.Text = CStr(10)
+		read_len.Text = 10
 	End Sub
 	
 	Private Sub Query_exit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Query_exit.Click

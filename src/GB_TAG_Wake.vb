@@ -16,7 +16,7 @@ Friend Class GB_TAG_Wake
 		pc_id_text = RFID08.pc_id.Text & "    "
 		' The padding keeps Mid from running short on a short ID; the first two characters are
 		' read as a hex reader number.
-		dev_no = CInt(Val("&H" & Mid(pc_id_text, 1, 2)))
+		dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
 		
 		Dim btAddress, bytText As String
         Dim MaskType As Byte
@@ -132,8 +132,8 @@ Friend Class GB_TAG_Wake
 	
 	Private Sub GB_TAG_Wake_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		M_Tid.Checked = True
-		Wake_Address.Text = CStr(0)
-		Wake_Len.Text = CStr(0)
+		Wake_Address.Text = 0
+		Wake_Len.Text = 0
 		Wake_Mask.Text = "0"
 	End Sub
 	

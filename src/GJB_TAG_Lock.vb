@@ -15,7 +15,7 @@ Friend Class GJB_TAG_Lock
         pc_id_text = RFID08.pc_id.Text & "    "
         dev_no = Val("&H" & Mid(pc_id_text, 1, 2))
         For C = 0 To 4
-            data_in(C) = &H0s
+            data_in(C) = &H0
         Next 
 
         ' Area code in byte 0 (TID 0 to user 3); with none checked it falls back to user, as Load
@@ -48,9 +48,9 @@ Friend Class GJB_TAG_Lock
         data_in(1) = action
 
         result1 = GJB_Lock_TAG(dev_no, data_in(0))
-        If result1 = &H0s Then
+        If result1 = 0 Then
             result.Text = " 锁定标签成功！ "
-        ElseIf result1 = &H1s Then
+        ElseIf result1 = 1 Then
             result.Text = " 锁定标签失败！"
         Else
             result.Text = " 锁定标签失败！ 错误代码=" & Hex(data_in(0))

@@ -57,11 +57,11 @@ Friend Class GJB_TAG_Write_Erase
 		' A return of 0 means success and 1 means failure; any other value also shows
 		' erase_para(0) in hex as the error code.
 		If (ret = 0) Then
-			Erase_result.Items.Add((" 块擦除标签数据成功！ "))
+			Erase_result.Items.Add(" 块擦除标签数据成功！ ")
 		ElseIf (ret = 1) Then 
-			Erase_result.Items.Add((" 块擦除标签数据失败！"))
+			Erase_result.Items.Add(" 块擦除标签数据失败！")
 		Else
-			Erase_result.Items.Add((" 块擦除标签数据失败！ 错误代码=" & Hex(erase_para(0))))
+			Erase_result.Items.Add(" 块擦除标签数据失败！ 错误代码=" & Hex(erase_para(0)))
 		End If
 		
 	End Sub

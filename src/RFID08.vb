@@ -253,7 +253,6 @@ Partial Friend Class RFID08
         List1.Items.Clear()
         Dim j As Integer
         Dim dev_no As Integer
-        Dim Ping(4), Ping1(4), Ping2(4), Ping22(4) As Byte
         Dim gjb_pwd(16) As Byte
 
         '--------------- 设置GJB密码-------------------------------

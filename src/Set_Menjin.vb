@@ -175,9 +175,6 @@ err_Renamed:
         Read_Bank.Text = 1
         address.Text = 0
         Read_len.Text = 4
-        Dim err1 As Object
-
-        err1 = ""
     End Sub
 
 End Class

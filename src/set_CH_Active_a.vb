@@ -1,5 +1,4 @@
 Friend Class set_CH_Active_a
-    Private status, i As Integer
     Private Sub set_CH_Active_a_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         National.Items.Add("0-国标920MHz")
         National.Items.Add("1-国标840MHz")

@@ -5,8 +5,6 @@
 Friend Class set_Device_a
 	Inherits System.Windows.Forms.Form
 	Dim status As Integer
-	Dim i As Integer
-	Dim ReadBuff(16) As Byte
 	Dim mode As Byte
 
     Private Sub clear_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles clear.Click
@@ -257,7 +255,6 @@ Friend Class set_Device_a
     End Sub
 
     Private Sub Set_BaudRate_A_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Set_BaudRate_A.Click
-        ' This local i hides the field of the same name.
         Dim i As Integer
 
         ' CDbl raises an error on non-numeric baud rate text, which jumps to hand.

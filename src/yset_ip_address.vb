@@ -26,15 +26,11 @@ Public Class yset_ip_address
         Dim j As Integer
         Dim i, OffPos As Byte
         Dim k As Integer
-        Dim buf_string() As String
-        Dim s_result() As Integer
-        ReDim s_result(6)
 
         Dim ff As Byte
         Dim dev_no As Long
 
 
-        Dim ch1, ch2 As Byte
         Dim address_param(20) As Byte
         Dim Tmp_string, Result_string As String
 
@@ -158,7 +154,6 @@ Public Class yset_ip_address
         ReDim ip_bits(4)
         Dim port_bits As Byte()
         ReDim port_bits(2)
-        Dim j As Integer
         Dim i, OffPos As Byte
         Dim k2 As Integer
         Dim buf_string() As String
@@ -167,7 +162,6 @@ Public Class yset_ip_address
         Dim p As Integer
 
 
-        Dim ch1, ch2 As Byte
         Dim address_param(20) As Byte
         Dim ff2 As Byte
         Dim dev_no As Long
