@@ -33,7 +33,7 @@ Friend Class GB_TAG_Loop_Read
 			If retn_int <> 0 Then
 				GoTo Out1
 			End If
-			If access_enable.CheckState = 1 Then
+			If access_enable.CheckState = CheckState.Checked Then
 				' 用户区1的读密码与写密码校验
 				retn_int = GB_Access_Proc(dev_no, 3, 0)
 				If retn_int <> 0 Then GoTo Out1
@@ -41,13 +41,13 @@ Friend Class GB_TAG_Loop_Read
 				If retn_int <> 0 Then GoTo Out1
 			End If
 			read_para(0) = 3 : read_para(1) = 0 : read_para(2) = 4 : read_para(3) = 0 : read_para(4) = 8
-			If read_enable.CheckState = 1 Then
+			If read_enable.CheckState = CheckState.Checked Then
 				retn_int = GB_Read_TAG(dev_no, read_para(0), read_data(0))
 			End If
 			If retn_int <> 0 Then GoTo Out1
 
 			write_para(0) = 3 : write_para(1) = 0 : write_para(2) = 4 : write_para(3) = 0 : write_para(4) = 1 : write_para(5) = &H55 : write_para(6) = &H55
-			If write_enable.CheckState = 1 Then
+			If write_enable.CheckState = CheckState.Checked Then
 				retn_int = GB_Write_TAG(dev_no, write_para(0))
 			End If
 			If retn_int <> 0 Then GoTo Out1
@@ -66,9 +66,9 @@ Out1:
 	End Sub
 
 	Private Sub GB_TAG_Loop_Read_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		access_enable.CheckState = 1
-		read_enable.CheckState = 0
-		write_enable.CheckState = 0
+		access_enable.CheckState = CheckState.Checked
+		read_enable.CheckState = CheckState.Unchecked
+		write_enable.CheckState = CheckState.Unchecked
 		exit_flag = 1
 		Command1.Text = "测   试"
 	End Sub

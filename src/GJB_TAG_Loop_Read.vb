@@ -29,7 +29,7 @@ Friend Class GJB_TAG_Loop_Read
 			If retn_int <> 0 Then
 				GoTo Out1
 			End If
-			If access_enable.CheckState = 1 Then
+			If access_enable.CheckState = CheckState.Checked Then
 				' 电子标签密码效验设定
 				' '0'字节:密码类型, 0:效验查询密码, 1:效验设置密码
 				Dim pwd_type As Byte
@@ -41,14 +41,14 @@ Friend Class GJB_TAG_Loop_Read
 				If retn_int <> 0 Then GoTo Out1
 			End If
 			read_para(0) = 3 : read_para(1) = 0 : read_para(2) = 0 : read_para(3) = 0 : read_para(4) = 8
-			If read_enable.CheckState = 1 Then
+			If read_enable.CheckState = CheckState.Checked Then
                 retn_int = GJB_Read_TAG(dev_no, read_para(0), read_data(0))
             End If
 				' With reading off, retn_int still holds the earlier zero, so this check passes.
 				If retn_int <> 0 Then GoTo Out1
 
 				write_para(0) = 3 : write_para(1) = 0 : write_para(2) = 4 : write_para(3) = 0 : write_para(4) = 1 : write_para(5) = &H55 : write_para(6) = &H55
-				If write_enable.CheckState = 1 Then
+				If write_enable.CheckState = CheckState.Checked Then
                 retn_int = GJB_Write_TAG(dev_no, write_para(0))
             End If
 				If retn_int <> 0 Then GoTo Out1
@@ -70,9 +70,9 @@ Friend Class GJB_TAG_Loop_Read
 
 
 	Private Sub GJB_TAG_Loop_Read_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		access_enable.CheckState = 1
-		read_enable.CheckState = 0
-		write_enable.CheckState = 0
+		access_enable.CheckState = CheckState.Checked
+		read_enable.CheckState = CheckState.Unchecked
+		write_enable.CheckState = CheckState.Unchecked
 		exit_flag = 1
 		Command1.Text = "测   试"
 	End Sub
