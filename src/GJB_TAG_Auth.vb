@@ -7,13 +7,13 @@ Friend Class GJB_TAG_Auth
         Dim mystr As String
         Dim sec_size, i As Integer
         Dim response As String
-        Dim status, pc_uint As Integer
-        Dim pc_id_str As String
+        Dim status, dev_no As Integer
+        Dim pc_id_text As String
         Dim sz_out(10) As Byte
-        pc_id_str = RFID08.pc_id.Text + "    "
-        ' The first two PC characters are read as one hex byte.
-        pc_uint = Val("&H" + Mid$(pc_id_str, 1, 2))
-        status = GJB_Get_SecPara(pc_uint, sz_out(0))
+        pc_id_text = RFID08.pc_id.Text + "    "
+        ' The first two characters of pc_id are read as one hex byte.
+        dev_no = Val("&H" + Mid$(pc_id_text, 1, 2))
+        status = GJB_Get_SecPara(dev_no, sz_out(0))
         If status = 0 Then ' 读成功
             response = ""
             ' The first returned byte counts the parameter bytes after it.
