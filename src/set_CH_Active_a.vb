@@ -71,7 +71,7 @@ Friend Class set_CH_Active_a
         Do Until t > 7
             ' Appending sixteen F's pads short input, so any missing bytes become FF; "0F" yields
             ' 0F followed by seven FF bytes.
-            hex_pair = Mid(Trim(Me.CH_Data.Text + "FFFFFFFFFFFFFFFF"), t * 2 + 1, 2)
+            hex_pair = Mid(Trim(CH_Data.Text + "FFFFFFFFFFFFFFFF"), t * 2 + 1, 2)
             CH_Active(t + 1) = Val("&h" + hex_pair)
             t = t + 1
         Loop
